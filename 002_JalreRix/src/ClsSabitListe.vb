@@ -1,0 +1,3 @@
+Public Class ClsSabitListe
+
+End Class
