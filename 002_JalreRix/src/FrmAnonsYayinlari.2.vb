@@ -18,10 +18,10 @@ Partial Public Class FrmAnonsYayinlari
         ' branch.
         If OflZil.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                ' This is the position of the last backslash, so only the file name is kept. For
+                ' This is the position of the last path separator, so only the file name is kept. For
                 ' example, with "C:\Sounds\a.mp3" it gives 9, and the next line takes 15 - 10 = 5
                 ' characters from index 10, which is "a.mp3".
-                BasSayi = OflZil.FileName.LastIndexOf("\")
+                BasSayi = OflZil.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar)
                 ' ZilAdi is a form field, not a local, so it keeps this value after the method
                 ' returns. It holds the name only, never the folder, and the recorded value
                 ' depends on that.

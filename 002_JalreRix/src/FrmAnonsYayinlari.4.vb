@@ -9,7 +9,7 @@ Partial Public Class FrmAnonsYayinlari
     ''' lessons 2 to 15 (Button61 down to Button48). Button62, the lesson 1 picker, is left enabled
     ''' because its click is the one that fills the whole column.
     ''' </summary>
-    Private Sub CheckBox75_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox75_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox75.CheckedChanged
         If CheckBox75.Checked Then
             Button61.Enabled = False
             Button60.Enabled = False
@@ -124,7 +124,7 @@ Partial Public Class FrmAnonsYayinlari
     ''' Afternoon counterpart of CheckBox75. Button76 down to Button63 pick afternoon Cikis lessons
     ''' 2 to 15, and Button77 stays enabled to fill the column.
     ''' </summary>
-    Private Sub CheckBox76_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox76_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox76.CheckedChanged
         If CheckBox76.Checked Then
             Button76.Enabled = False
             Button75.Enabled = False

@@ -1,6 +1,10 @@
 Partial Public Class FrmAnonsYayinlari
     Inherits System.Windows.Forms.Form
 
+    ' The last picked bell's bare name (kept between picks) and where it starts in the path.
+    Dim ZilAdi As String
+    Dim BasSayi As Integer
+
 	''' <summary>
 	''' These fields are not in numeric or lesson order, and the number in a box's name does not
 	''' give its place on the form. The lesson and announcement each box shows is fixed only by the

@@ -260,4 +260,6 @@ Partial Public Class FrmDersMuzikleri
         KontroleBasla = True
     End Sub
 
+    Private Sub MuziklerinTumunuGetir()
+    End Sub
 End Class

@@ -377,59 +377,59 @@ Partial Public Class FrmDersZilleri
     ''' <summary>
     ''' Afternoon entry, lesson 2. Per the 145-n / 144-n rule, Button143 sets TextBox142.
     ''' </summary>
-    Private Sub Button143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button143.Click
         ZilSec(TextBox142, "Ders_2", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button142.Click
         ZilSec(TextBox141, "Ders_3", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button141.Click
         ZilSec(TextBox140, "Ders_4", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button140.Click
         ZilSec(TextBox139, "Ders_5", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button139.Click
         ZilSec(TextBox138, "Ders_6", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button138.Click
         ZilSec(TextBox137, "Ders_7", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button137.Click
         ZilSec(TextBox136, "Ders_8", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button136.Click
         ZilSec(TextBox135, "Ders_9", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button135.Click
         ZilSec(TextBox134, "Ders_10", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button134.Click
         ZilSec(TextBox133, "Ders_11", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button133.Click
         ZilSec(TextBox132, "Ders_12", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button132.Click
         ZilSec(TextBox131, "Ders_13", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button131.Click
         ZilSec(TextBox130, "Ders_14", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button130.Click
         ZilSec(TextBox129, "Ders_15", "Giris", "Oglenci")
     End Sub
 
@@ -486,59 +486,59 @@ Partial Public Class FrmDersZilleri
     ''' <summary>
     ''' Afternoon teacher, lesson 2. Per the 121-n / 120-n rule, Button119 sets TextBox118.
     ''' </summary>
-    Private Sub Button119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button119.Click
         ZilSec(TextBox118, "Ders_2", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button118.Click
         ZilSec(TextBox117, "Ders_3", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button117.Click
         ZilSec(TextBox116, "Ders_4", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116.Click
         ZilSec(TextBox115, "Ders_5", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button115.Click
         ZilSec(TextBox114, "Ders_6", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button114.Click
         ZilSec(TextBox113, "Ders_7", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button113.Click
         ZilSec(TextBox112, "Ders_8", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button112.Click
         ZilSec(TextBox111, "Ders_9", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button111.Click
         ZilSec(TextBox110, "Ders_10", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button110.Click
         ZilSec(TextBox109, "Ders_11", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button109.Click
         ZilSec(TextBox108, "Ders_12", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button108.Click
         ZilSec(TextBox107, "Ders_13", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button107.Click
         ZilSec(TextBox106, "Ders_14", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button106.Click
         ZilSec(TextBox105, "Ders_15", "Ogretmen", "Oglenci")
     End Sub
 
@@ -594,59 +594,59 @@ Partial Public Class FrmDersZilleri
     ''' <summary>
     ''' Afternoon exit, lesson 2. Button95 sets TextBox95, and lesson n uses 97-n for both controls.
     ''' </summary>
-    Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button95.Click
         ZilSec(TextBox95, "Ders_2", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button94.Click
         ZilSec(TextBox94, "Ders_3", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button93.Click
         ZilSec(TextBox93, "Ders_4", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button92.Click
         ZilSec(TextBox92, "Ders_5", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button91.Click
         ZilSec(TextBox91, "Ders_6", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button90.Click
         ZilSec(TextBox90, "Ders_7", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button89.Click
         ZilSec(TextBox89, "Ders_8", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button88.Click
         ZilSec(TextBox88, "Ders_9", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button87.Click
         ZilSec(TextBox87, "Ders_10", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button86.Click
         ZilSec(TextBox86, "Ders_11", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button85.Click
         ZilSec(TextBox85, "Ders_12", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button84.Click
         ZilSec(TextBox84, "Ders_13", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button83.Click
         ZilSec(TextBox83, "Ders_14", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button82.Click
         ZilSec(TextBox82, "Ders_15", "Cikis", "Oglenci")
     End Sub
 

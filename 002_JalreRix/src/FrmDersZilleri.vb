@@ -4,6 +4,10 @@ Imports JalreRix.mdlGlobal
 Partial Public Class FrmDersZilleri
     Inherits Form
 
+    ' The last picked bell's bare name (kept between picks) and where it starts in the path.
+    Dim ZilAdi As String
+    Dim BasSayi As Integer
+
 
     ''' <summary>
     ''' Lets the user choose a bell sound, copies it into the program's music folder, and records
@@ -19,10 +23,10 @@ Partial Public Class FrmDersZilleri
         ' Everything except the cancel branch depends on the user confirming a file.
         If OflZil.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                ' FileName from the dialog is a full path, so at least one backslash is expected
+                ' FileName from the dialog is a full path, so at least one separator is expected
                 ' here.
-                BasSayi = OflZil.FileName.LastIndexOf("\")
-                ' Takes everything after the last backslash as the bare file name. For example,
+                BasSayi = OflZil.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar)
+                ' Takes everything after the last separator as the bare file name. For example,
                 ' "C:\Sesler\zil.mp3" gives BasSayi = 9, start 10, length 17 - 10 = 7, so the
                 ' result is "zil.mp3".
                 ZilAdi = OflZil.FileName.Substring((BasSayi + 1), (OflZil.FileName.Length - (BasSayi + 1)))

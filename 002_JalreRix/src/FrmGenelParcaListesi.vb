@@ -8,7 +8,7 @@ Public Class FrmGenelParcaListesi
         LstParcaList.Items.Clear()
         ' Sections 0 to 100 are read, which is 101 in all. Entries with an empty name or with Sil
         ' set are hidden.
-        For cikis = 0 To 100
+        For cikis As Integer = 0 To 100
             ParcListAdi = iniOkuMuzik("ParcaListesi" & cikis, "ParcaListesiAdi", MedkaFixed.Fixed.IniValueType.String)
             Sil = iniOkuMuzik("ParcaListesi" & cikis, "Sil", MedkaFixed.Fixed.IniValueType.Boolean)
             If ParcListAdi <> "" And Sil = False Then

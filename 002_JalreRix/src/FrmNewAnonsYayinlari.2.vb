@@ -30,10 +30,10 @@ Partial Public Class FrmNewAnonsYayinlari
         If OflZil.ShowDialog = DialogResult.OK Then
  
             Try
-                ' LastIndexOf gives the position of the final backslash, or -1 if there is none.
+                ' LastIndexOf gives the position of the final path separator, or -1 if there is none.
                 ' With -1 the Substring below takes the whole FileName as the name.
-                BasSayi = OflZil.FileName.LastIndexOf("\")
-                ' Keeps everything after the last backslash. Example: for "C:\Ses\zil1.mp3"
+                BasSayi = OflZil.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar)
+                ' Keeps everything after the last separator. Example: for "C:\Ses\zil1.mp3"
                 ' (length 15) BasSayi is 6, so Substring(7, 8) yields "zil1.mp3".
                 ZilAdi = OflZil.FileName.Substring((BasSayi + 1), (OflZil.FileName.Length - (BasSayi + 1)))
                 ' This is set before the copy, so the box shows the chosen name even when the copy

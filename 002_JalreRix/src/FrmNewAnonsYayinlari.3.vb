@@ -7,7 +7,7 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' ticked: CheckBox73 locks the lesson 2 to 15 start buttons but never Button1, so the copy can
     ''' only start here.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         ' The strings passed here spell the same lesson, bell and shift names that the copy block
         ' below writes directly through TempGlobalMuzik.Sabahci_.Ders_n.Giris. Keep the two
@@ -64,72 +64,72 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' - 2) for lesson n. Here n = 2 gives Button4 and TextBox4. Renumbering the controls breaks
     ''' this mapping silently.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
         ZilSec(TextBox4, "Ders_2", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
         ZilSec(TextBox7, "Ders_3", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
 
         ZilSec(TextBox10, "Ders_4", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
 
         ZilSec(TextBox13, "Ders_5", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
 
         ZilSec(TextBox16, "Ders_6", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
 
         ZilSec(TextBox19, "Ders_7", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
 
         ZilSec(TextBox22, "Ders_8", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
 
         ZilSec(TextBox25, "Ders_9", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
 
         ZilSec(TextBox28, "Ders_10", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
 
         ZilSec(TextBox31, "Ders_11", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
 
         ZilSec(TextBox34, "Ders_12", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
 
         ZilSec(TextBox37, "Ders_13", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
 
         ZilSec(TextBox40, "Ders_14", "Giris", "Sabahci")
     End Sub
 
-    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
 
         ZilSec(TextBox43, "Ders_15", "Giris", "Sabahci")
     End Sub
@@ -138,7 +138,7 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' Morning-shift lesson 1 teacher bell. This is the copy source for CheckBox74, which locks
     ''' Button5 to Button44 but leaves Button2 usable.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         ZilSec(TextBox2, "Ders_1", "Ogretmen", "Sabahci")
         ' Same rule as the start bell. A "Boş" choice is not spread, and ticking CheckBox74 copies
@@ -190,72 +190,72 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' Morning teacher bell for lesson n uses Button(3n - 1) and TextBox(3n - 1). For example,
     ''' lesson 3 uses Button8 and TextBox8.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         ZilSec(TextBox5, "Ders_2", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
 
         ZilSec(TextBox8, "Ders_3", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
 
         ZilSec(TextBox11, "Ders_4", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
 
         ZilSec(TextBox14, "Ders_5", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
 
         ZilSec(TextBox17, "Ders_6", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
 
         ZilSec(TextBox20, "Ders_7", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
 
         ZilSec(TextBox23, "Ders_8", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
 
         ZilSec(TextBox26, "Ders_9", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
 
         ZilSec(TextBox29, "Ders_10", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
 
         ZilSec(TextBox32, "Ders_11", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
 
         ZilSec(TextBox35, "Ders_12", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
 
         ZilSec(TextBox38, "Ders_13", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
 
         ZilSec(TextBox41, "Ders_14", "Ogretmen", "Sabahci")
     End Sub
 
-    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
 
         ZilSec(TextBox44, "Ders_15", "Ogretmen", "Sabahci")
     End Sub
@@ -263,7 +263,7 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' <summary>
     ''' Morning-shift lesson 1 end bell, the copy source when CheckBox75 is ticked.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         ZilSec(TextBox3, "Ders_1", "Cikis", "Sabahci")
         ' Copies only on this click and only when the choice is not "Boş". Otherwise lessons 2 to
@@ -311,72 +311,72 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' Morning end bell for lesson n uses Button(3n) and TextBox(3n). For example, lesson 4 uses
     ''' Button12 and TextBox12.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
         ZilSec(TextBox6, "Ders_2", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
 
         ZilSec(TextBox9, "Ders_3", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
 
         ZilSec(TextBox12, "Ders_4", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
 
         ZilSec(TextBox15, "Ders_5", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
 
         ZilSec(TextBox18, "Ders_6", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
 
         ZilSec(TextBox21, "Ders_7", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
 
         ZilSec(TextBox24, "Ders_8", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
 
         ZilSec(TextBox27, "Ders_9", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
 
         ZilSec(TextBox30, "Ders_10", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
 
         ZilSec(TextBox33, "Ders_11", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
 
         ZilSec(TextBox36, "Ders_12", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
 
         ZilSec(TextBox39, "Ders_13", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
 
         ZilSec(TextBox42, "Ders_14", "Cikis", "Sabahci")
     End Sub
 
-    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
 
         ZilSec(TextBox45, "Ders_15", "Cikis", "Sabahci")
     End Sub
@@ -386,7 +386,7 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' sits outside the run used by lessons 2 to 15. Its box is TextBox144, while lessons 2 to 15
     ''' use TextBox142 down to TextBox129.
     ''' </summary>
-    Private Sub Button144_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button144_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button144.Click
 
         ' The shift is passed as "Oglenci", which matches the Oglenci_ branch written directly in
         ' the copy block below.
@@ -442,72 +442,72 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' - n). For example, lesson 2 uses Button143 and TextBox142, and lesson 15 uses Button130 and
     ''' TextBox129.
     ''' </summary>
-    Private Sub Button143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button143.Click
 
         ZilSec(TextBox142, "Ders_2", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button142.Click
 
         ZilSec(TextBox141, "Ders_3", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button141.Click
 
         ZilSec(TextBox140, "Ders_4", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button140.Click
 
         ZilSec(TextBox139, "Ders_5", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button139.Click
 
         ZilSec(TextBox138, "Ders_6", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button138.Click
 
         ZilSec(TextBox137, "Ders_7", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button137.Click
 
         ZilSec(TextBox136, "Ders_8", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button136.Click
 
         ZilSec(TextBox135, "Ders_9", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button135.Click
 
         ZilSec(TextBox134, "Ders_10", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button134.Click
 
         ZilSec(TextBox133, "Ders_11", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button133.Click
 
         ZilSec(TextBox132, "Ders_12", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button132.Click
 
         ZilSec(TextBox131, "Ders_13", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button131.Click
 
         ZilSec(TextBox130, "Ders_14", "Giris", "Oglenci")
     End Sub
 
-    Private Sub Button130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button130.Click
 
         ZilSec(TextBox129, "Ders_15", "Giris", "Oglenci")
     End Sub
@@ -516,7 +516,7 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' Afternoon-shift lesson 1 teacher bell. Its box is TextBox143, outside the TextBox118 to
     ''' TextBox105 run used by lessons 2 to 15.
     ''' </summary>
-    Private Sub Button120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button120.Click
 
         ZilSec(TextBox143, "Ders_1", "Ogretmen", "Oglenci")
 
@@ -571,72 +571,72 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' lesson 2 uses Button119 and TextBox118. Lesson 1's button, Button120, fits the button rule,
     ''' but its box, TextBox143, does not fit the box rule.
     ''' </summary>
-    Private Sub Button119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button119.Click
 
         ZilSec(TextBox118, "Ders_2", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button118.Click
 
         ZilSec(TextBox117, "Ders_3", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button117.Click
 
         ZilSec(TextBox116, "Ders_4", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116.Click
 
         ZilSec(TextBox115, "Ders_5", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button115.Click
 
         ZilSec(TextBox114, "Ders_6", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button114.Click
 
         ZilSec(TextBox113, "Ders_7", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button113.Click
 
         ZilSec(TextBox112, "Ders_8", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button112.Click
 
         ZilSec(TextBox111, "Ders_9", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button111.Click
 
         ZilSec(TextBox110, "Ders_10", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button110.Click
 
         ZilSec(TextBox109, "Ders_11", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button109.Click
 
         ZilSec(TextBox108, "Ders_12", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button108.Click
 
         ZilSec(TextBox107, "Ders_13", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button107.Click
 
         ZilSec(TextBox106, "Ders_14", "Ogretmen", "Oglenci")
     End Sub
 
-    Private Sub Button106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button106.Click
 
         ZilSec(TextBox105, "Ders_15", "Ogretmen", "Oglenci")
     End Sub
@@ -645,7 +645,7 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' Afternoon-shift lesson 1 end bell. Its box is TextBox119, while lessons 2 to 15 use
     ''' TextBox95 down to TextBox82.
     ''' </summary>
-    Private Sub Button96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button96.Click
 
         ZilSec(TextBox119, "Ders_1", "Cikis", "Oglenci")
 
@@ -700,72 +700,72 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' equals the button number, so lesson 2 is Button95 with TextBox95. Lesson 1 pairs Button96
     ''' with TextBox119.
     ''' </summary>
-    Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button95.Click
 
         ZilSec(TextBox95, "Ders_2", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button94.Click
 
         ZilSec(TextBox94, "Ders_3", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button93.Click
 
         ZilSec(TextBox93, "Ders_4", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button92.Click
 
         ZilSec(TextBox92, "Ders_5", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button91.Click
 
         ZilSec(TextBox91, "Ders_6", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button90.Click
 
         ZilSec(TextBox90, "Ders_7", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button89.Click
 
         ZilSec(TextBox89, "Ders_8", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button88.Click
 
         ZilSec(TextBox88, "Ders_9", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button87.Click
 
         ZilSec(TextBox87, "Ders_10", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button86.Click
 
         ZilSec(TextBox86, "Ders_11", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button85.Click
 
         ZilSec(TextBox85, "Ders_12", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button84.Click
 
         ZilSec(TextBox84, "Ders_13", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button83.Click
 
         ZilSec(TextBox83, "Ders_14", "Cikis", "Oglenci")
     End Sub
 
-    Private Sub Button82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button82.Click
 
         ZilSec(TextBox82, "Ders_15", "Cikis", "Oglenci")
     End Sub
@@ -774,7 +774,7 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' Locks or unlocks the morning start-bell buttons to match the copy-to-all choice. It only
     ''' changes Enabled and does not copy any announcement.
     ''' </summary>
-    Private Sub CheckBox73_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox73_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox73.CheckedChanged
 
         Select Case CheckBox73.Checked
 
@@ -824,7 +824,7 @@ Partial Public Class FrmNewAnonsYayinlari
     ''' Same locking rule for the morning teacher bell. Button2 is left out of both branches, so
     ''' lesson 1 stays selectable whether the box is ticked or not.
     ''' </summary>
-    Private Sub CheckBox74_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox74_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox74.CheckedChanged
 
         Select Case CheckBox74.Checked
 

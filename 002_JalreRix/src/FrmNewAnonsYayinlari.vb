@@ -1,6 +1,10 @@
 Partial Public Class FrmNewAnonsYayinlari
     Inherits System.Windows.Forms.Form
 
+    ' The last picked bell's bare name (kept between picks) and where it starts in the path.
+    Dim ZilAdi As String
+    Dim BasSayi As Integer
+
     Friend WithEvents TextBox129 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox130 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox131 As System.Windows.Forms.TextBox

@@ -272,4 +272,6 @@ Partial Public Class FrmNewDersMuzikleri
     ''' </summary>
     Friend WithEvents CmbTenefusSes As System.Windows.Forms.ComboBox
     Friend WithEvents CmbDersSaatiSes As System.Windows.Forms.ComboBox
+    Private Sub MuziklerinTumunuGetir()
+    End Sub
 End Class
