@@ -334,7 +334,7 @@ Public Class FrmMDI
 
             ' The title must match this exact text. Any other title is treated as having an active
             ' program, and the bell file is played.
-            If Me.Text <> "Dordetra Zil - Aktif Program Yok" Then
+            If Me.Text <> "Uzman Zil - Aktif Program Yok" Then
 
                 ' Plays the bell file configured for the first lesson's exit in CalmaListesi.
                 MuzikCal(Application.StartupPath & "\Müzikler\Müzikler\" & CalmaListesi.Sabahci_.Ders_1.Cikis.Zil, 0, False)

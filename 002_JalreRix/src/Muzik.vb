@@ -17,7 +17,7 @@ Public Class Muzik
 #Region "Fields"
     Private ClsFix As New MedkaFixed.Fixed
     Public g As Audio
-    Private Timer As Timer
+    Private WithEvents Timer As New Timer
     Public Pozisyon_ As Pozisyon
     Public Event Posizyon(ByVal p As Pozisyon)
     Private AktifDosya As String
@@ -29,7 +29,7 @@ Public Class Muzik
         Return t.ToString
     End Function
 
-    Private Sub Timer_Tick()
+    Private Sub Timer_Tick() Handles Timer.Tick
         ' Stored in 100-nanosecond units: 42 s becomes 420,000,000, which TrackBarAyarla divides
         ' back by 1E+07.
         Pozisyon_.Pozisyon_Double = ClsFix.ToLong(g.CurrentPosition) * 10000000L

@@ -1,0 +1,95 @@
+Imports System.IO
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the tests share: the program's folder, its files, the default FrmMDI, and a way to answer
+''' the message boxes that the program's handlers open.
+''' </summary>
+Public Module Yardimci
+    Public ReadOnly Klasor As String = Application.StartupPath
+    Public ReadOnly MuzikIni As String = Path.Combine(Klasor, "Muzik.ini")
+
+    Public Function Ana() As JalreRix.FrmMDI
+        Return JalreRix.My.MyProject.Forms.FrmMDI
+    End Function
+
+    ''' <summary>Writes Muzik.ini and shows the main window, whose Load picks today's program.</summary>
+    Public Sub Baslat(ByVal ini As String)
+        Temizle()
+        File.WriteAllText(MuzikIni, ini)
+        JalreRix.My.MyProject.Forms.FrmMDI = Nothing
+        Ana.Show()
+        Pompala(50)
+    End Sub
+
+    ''' <summary>Removes everything the program wrote next to itself.</summary>
+    Public Sub Temizle()
+        JalreRix.mdlGlobal.MuzikDurdur()
+        For Each f In {"Muzik.ini", "JalreRix.ini", "LogDosyası.txt", "Versiyon.txt"}
+            File.Delete(Path.Combine(Klasor, f))
+        Next
+        If Directory.Exists(Path.Combine(Klasor, "Müzikler")) Then Directory.Delete(Path.Combine(Klasor, "Müzikler"), True)
+    End Sub
+
+    Public Sub Pompala(ByVal ms As Integer)
+        Dim sw = Stopwatch.StartNew()
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop While sw.ElapsedMilliseconds < ms
+    End Sub
+
+    ''' <summary>Runs the action; the first modal window it opens is answered with the button text given.</summary>
+    Public Function Diyalog(ByVal islem As Action, Optional ByVal cevap As String = Nothing) As String
+        Dim metin As String = Nothing
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Modal Then
+                                       t.Stop()
+                                       metin = f.Text & "|" & String.Join("|", Metinler(f))
+                                       Dim b = Dugme(f, cevap)
+                                       If b IsNot Nothing Then b.PerformClick() Else f.Close()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        islem()
+        t.Stop()
+        Return metin
+    End Function
+
+    Private Function Metinler(ByVal c As Control) As IEnumerable(Of String)
+        Dim l As New List(Of String) From {c.Text}
+        ' A message box draws its message itself; it keeps it in a field of its own.
+        For Each a In c.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If a.FieldType Is GetType(String) Then l.Add(CStr(a.GetValue(c)))
+        Next
+        For Each x As Control In c.Controls
+            l.AddRange(Metinler(x))
+        Next
+        Return l
+    End Function
+
+    Private Function Dugme(ByVal c As Control, ByVal metin As String) As Button
+        For Each x As Control In c.Controls
+            If TypeOf x Is Button AndAlso metin IsNot Nothing AndAlso x.Text.Replace("&", "") = metin Then Return x
+            Dim b = Dugme(x, metin)
+            If b IsNot Nothing Then Return b
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>A silent 16-bit mono WAV of the given length.</summary>
+    Public Sub Wav(ByVal yol As String, ByVal saniye As Double)
+        Directory.CreateDirectory(Path.GetDirectoryName(yol))
+        Dim veri As Integer = CInt(8000 * saniye) * 2
+        Using w As New BinaryWriter(File.Create(yol))
+            w.Write(Text.Encoding.ASCII.GetBytes("RIFF")) : w.Write(36 + veri) : w.Write(Text.Encoding.ASCII.GetBytes("WAVEfmt "))
+            w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1)) : w.Write(8000) : w.Write(16000) : w.Write(CShort(2)) : w.Write(CShort(16))
+            w.Write(Text.Encoding.ASCII.GetBytes("data")) : w.Write(veri) : w.Write(New Byte(veri - 1) {})
+        End Using
+    End Sub
+End Module
