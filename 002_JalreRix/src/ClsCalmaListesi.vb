@@ -37,7 +37,7 @@ Public Class ClsCalmaListesi
     ''' Fills the Ders_1 to Ders_24 fields of a boxed shift. The keys are fixed: entry and exit are
     ''' the student's bell with "_Giris" or "_Cikis", the teacher's bell has no suffix.
     ''' </summary>
-    Private Shared Function DersleriKur(ByVal Vardiya As Object, ByVal Tipi As ZilTipi) As Object
+    Private Shared Function DersleriKur(ByVal Vardiya As ValueType, ByVal Tipi As ZilTipi) As ValueType
         For Each Alan As Reflection.FieldInfo In Vardiya.GetType.GetFields
             Dim No As Integer = CInt(Alan.Name.Substring(5))
             Dim Yeni As Ders

@@ -686,6 +686,9 @@ Module MdlAutoPlayList_
     ''' music straight away.
     ''' </summary>
     Public Sub PlayAnonsYurut()
+        ' With no schedule loaded (no program today, or no Muzik.ini yet) there is no slot to go
+        ' on with after a track ends.
+        If AnonsYayinlari.Count = 0 Then Exit Sub
         If CalanMuzikNo = CalanMuzik.AnonsuCalacak And AnonsYayinlari(Indexx) <> "" Then
             ' Announcement files are under Müzikler\Anonslar in the program folder.
             MuzikCal(Application.StartupPath & "\Müzikler\Anonslar\" & AnonsYayinlari(Indexx), 0, False)

@@ -9,6 +9,18 @@ Imports System.IO
 Public Module Yardimci
     Public ReadOnly Klasor As String = Application.StartupPath
     Public ReadOnly MuzikIni As String = Path.Combine(Klasor, "Muzik.ini")
+    ''' <summary>The last exception a handler let escape onto the UI thread.</summary>
+    Public Hata As Exception
+
+    Sub New()
+        AddHandler Application.ThreadException, Sub(s, e) Hata = e.Exception
+    End Sub
+
+    ''' <summary>Muzik.ini with one program, Program_0, played on today's weekday, plus extra lines.</summary>
+    Public Function BugunkuProgram(ByVal ParamArray satirlar As String()) As String
+        Return "[Genel_Ayarlar]" & vbLf & "Son_Liste=0" & vbLf & "[Program_0]" & vbLf & "Sil=0" & vbLf & "ListeAdi=Program 0" & vbLf &
+            "Etiket=Sabah" & vbLf & "CalmaTipi=Gün" & vbLf & "CalmaZamani=" & Date.Now.ToString("dddd") & vbLf & String.Join(vbLf, satirlar) & vbLf
+    End Function
 
     Public Function Ana() As JalreRix.FrmMDI
         Return JalreRix.My.MyProject.Forms.FrmMDI
@@ -17,15 +29,28 @@ Public Module Yardimci
     ''' <summary>Writes Muzik.ini and shows the main window, whose Load picks today's program.</summary>
     Public Sub Baslat(ByVal ini As String)
         Temizle()
+        Hata = Nothing
         File.WriteAllText(MuzikIni, ini)
-        JalreRix.My.MyProject.Forms.FrmMDI = Nothing
-        Ana.Show()
+        Yukle()
+    End Sub
+
+    ''' <summary>Shows the main window, or raises its Load again: the program's start, run on the one default instance.</summary>
+    Public Sub Yukle()
+        If Ana.Visible Then
+            GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ana, {EventArgs.Empty})
+        Else
+            Ana.Show()
+        End If
         Pompala(50)
     End Sub
 
     ''' <summary>Removes everything the program wrote next to itself.</summary>
     Public Sub Temizle()
         JalreRix.mdlGlobal.MuzikDurdur()
+        ' The three sound buttons are toggles; a test starts with all three off.
+        For Each bayrak In {"ManuelZil", "IstiklalMarsi", "SaygiDurusu"}
+            GetType(JalreRix.FrmMDI).GetField(bayrak, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Ana, False)
+        Next
         For Each f In {"Muzik.ini", "JalreRix.ini", "LogDosyası.txt", "Versiyon.txt"}
             File.Delete(Path.Combine(Klasor, f))
         Next
