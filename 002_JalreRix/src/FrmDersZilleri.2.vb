@@ -770,4 +770,267 @@ Partial Public Class FrmDersZilleri
         End If
     End Sub
 
+    ''' <summary>
+    ''' The two shift panels are shown one at a time, as in FrmAnonsYayinlari. Button46 (morning
+    ''' Geri) and Button49 (afternoon İleri) leave the screen for OncekiEkran and SonrakiEkran.
+    ''' </summary>
+    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
+        PnlSabahDersZili.Visible = False
+        PnlOglenDersZili.Visible = True
+    End Sub
+
+    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
+        PnlSabahDersZili.Visible = True
+        PnlOglenDersZili.Visible = False
+    End Sub
+
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
+        EkranaGec(OncekiEkran())
+    End Sub
+
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
+        EkranaGec(SonrakiEkran())
+    End Sub
+
+    ''' <summary>
+    ''' The screen before this one in the program edit chain. FrmNewDersZilleri overrides it.
+    ''' </summary>
+    Protected Overridable Function OncekiEkran() As Form
+        Return New FrmDersSaatleri
+    End Function
+
+    ''' <summary>
+    ''' The screen after this one in the program edit chain. FrmNewDersZilleri overrides it.
+    ''' </summary>
+    Protected Overridable Function SonrakiEkran() As Form
+        Return New FrmAnonsYayinlari
+    End Function
+
+    ''' <summary>
+    ''' Hosts frm in FrmMDI.PnlIcerik in place of this screen, with the same steps as
+    ''' FrmAnonsYayinlari's BtnGeri. TopLevel must be False before the form is added.
+    ''' </summary>
+    Private Sub EkranaGec(ByVal frm As Form)
+        frm.Dock = DockStyle.Fill
+        frm.Visible = True
+        frm.TopLevel = False
+        FrmMDI.PnlIcerik.Controls.Clear()
+        FrmMDI.PnlIcerik.Controls.Add(frm)
+    End Sub
+
+    ''' <summary>
+    ''' Clears the morning Giris column, both the boxes and the stored bells.
+    ''' </summary>
+    Private Sub Button78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button78.Click
+        TextBox1.Text = ""
+        TextBox4.Text = ""
+        TextBox7.Text = ""
+        TextBox10.Text = ""
+        TextBox13.Text = ""
+        TextBox16.Text = ""
+        TextBox19.Text = ""
+        TextBox22.Text = ""
+        TextBox25.Text = ""
+        TextBox28.Text = ""
+        TextBox31.Text = ""
+        TextBox34.Text = ""
+        TextBox37.Text = ""
+        TextBox40.Text = ""
+        TextBox43.Text = ""
+        globalMuzik.Sabahci_.Ders_1.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_2.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_3.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_4.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_5.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_6.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_7.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_8.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_9.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_10.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_11.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_12.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_13.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_14.Giris.Zil = ""
+        globalMuzik.Sabahci_.Ders_15.Giris.Zil = ""
+    End Sub
+
+    ''' <summary>
+    ''' Clears the morning Ogretmen column.
+    ''' </summary>
+    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
+        TextBox2.Text = ""
+        TextBox5.Text = ""
+        TextBox8.Text = ""
+        TextBox11.Text = ""
+        TextBox14.Text = ""
+        TextBox17.Text = ""
+        TextBox20.Text = ""
+        TextBox23.Text = ""
+        TextBox26.Text = ""
+        TextBox29.Text = ""
+        TextBox32.Text = ""
+        TextBox35.Text = ""
+        TextBox38.Text = ""
+        TextBox41.Text = ""
+        TextBox44.Text = ""
+        globalMuzik.Sabahci_.Ders_1.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_2.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_3.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_4.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_5.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_6.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_7.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_8.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_9.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_10.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_11.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_12.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_13.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_14.Ogretmen.Zil = ""
+        globalMuzik.Sabahci_.Ders_15.Ogretmen.Zil = ""
+    End Sub
+
+    ''' <summary>
+    ''' Clears the morning Cikis column. CheckBox75 keeps its state.
+    ''' </summary>
+    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
+        TextBox3.Text = ""
+        TextBox6.Text = ""
+        TextBox9.Text = ""
+        TextBox12.Text = ""
+        TextBox15.Text = ""
+        TextBox18.Text = ""
+        TextBox21.Text = ""
+        TextBox24.Text = ""
+        TextBox27.Text = ""
+        TextBox30.Text = ""
+        TextBox33.Text = ""
+        TextBox36.Text = ""
+        TextBox39.Text = ""
+        TextBox42.Text = ""
+        TextBox45.Text = ""
+        globalMuzik.Sabahci_.Ders_1.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_2.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_3.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_4.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_5.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_6.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_7.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_8.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_9.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_10.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_11.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_12.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_13.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_14.Cikis.Zil = ""
+        globalMuzik.Sabahci_.Ders_15.Cikis.Zil = ""
+    End Sub
+
+    ''' <summary>
+    ''' Clears the afternoon Giris column: TextBox144, then 142 down to 129.
+    ''' </summary>
+    Private Sub Button54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click
+        TextBox144.Text = ""
+        TextBox142.Text = ""
+        TextBox141.Text = ""
+        TextBox140.Text = ""
+        TextBox139.Text = ""
+        TextBox138.Text = ""
+        TextBox137.Text = ""
+        TextBox136.Text = ""
+        TextBox135.Text = ""
+        TextBox134.Text = ""
+        TextBox133.Text = ""
+        TextBox132.Text = ""
+        TextBox131.Text = ""
+        TextBox130.Text = ""
+        TextBox129.Text = ""
+        globalMuzik.Oglenci_.Ders_1.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_2.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_3.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_4.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_5.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_6.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_7.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_8.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_9.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_10.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_11.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_12.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_13.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_14.Giris.Zil = ""
+        globalMuzik.Oglenci_.Ders_15.Giris.Zil = ""
+    End Sub
+
+    ''' <summary>
+    ''' Clears the afternoon Ogretmen column: TextBox143, then 118 down to 105.
+    ''' </summary>
+    Private Sub Button53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button53.Click
+        TextBox143.Text = ""
+        TextBox118.Text = ""
+        TextBox117.Text = ""
+        TextBox116.Text = ""
+        TextBox115.Text = ""
+        TextBox114.Text = ""
+        TextBox113.Text = ""
+        TextBox112.Text = ""
+        TextBox111.Text = ""
+        TextBox110.Text = ""
+        TextBox109.Text = ""
+        TextBox108.Text = ""
+        TextBox107.Text = ""
+        TextBox106.Text = ""
+        TextBox105.Text = ""
+        globalMuzik.Oglenci_.Ders_1.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_2.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_3.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_4.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_5.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_6.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_7.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_8.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_9.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_10.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_11.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_12.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_13.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_14.Ogretmen.Zil = ""
+        globalMuzik.Oglenci_.Ders_15.Ogretmen.Zil = ""
+    End Sub
+
+    ''' <summary>
+    ''' Clears the afternoon Cikis column: TextBox119, then 95 down to 82.
+    ''' </summary>
+    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
+        TextBox119.Text = ""
+        TextBox95.Text = ""
+        TextBox94.Text = ""
+        TextBox93.Text = ""
+        TextBox92.Text = ""
+        TextBox91.Text = ""
+        TextBox90.Text = ""
+        TextBox89.Text = ""
+        TextBox88.Text = ""
+        TextBox87.Text = ""
+        TextBox86.Text = ""
+        TextBox85.Text = ""
+        TextBox84.Text = ""
+        TextBox83.Text = ""
+        TextBox82.Text = ""
+        globalMuzik.Oglenci_.Ders_1.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_2.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_3.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_4.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_5.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_6.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_7.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_8.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_9.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_10.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_11.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_12.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_13.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_14.Cikis.Zil = ""
+        globalMuzik.Oglenci_.Ders_15.Cikis.Zil = ""
+    End Sub
 End Class
