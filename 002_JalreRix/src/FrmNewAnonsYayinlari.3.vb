@@ -866,4 +866,325 @@ Partial Public Class FrmNewAnonsYayinlari
 
     End Sub
 
+    Private Sub FrmNewAnonsYayinlari_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AnonslariGetir()
+    End Sub
+
+    ''' <summary>
+    ''' İleri on the morning panel and Geri on the afternoon panel switch between the two shift
+    ''' panels; Geri on the morning panel and İleri on the afternoon panel leave the screen.
+    ''' </summary>
+    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
+        PnlAnonsSabahNew.Visible = False
+        PnlAnonsOglenNew.Visible = True
+    End Sub
+
+    Private Sub Button145_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button145.Click
+        PnlAnonsSabahNew.Visible = True
+        PnlAnonsOglenNew.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Back to the wizard's bell screen.
+    ''' </summary>
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
+        Dim frm As New FrmNewDersZilleri
+        frm.Dock = DockStyle.Fill
+        frm.Visible = True
+        frm.TopLevel = False
+        FrmMDI.PnlIcerik.Controls.Clear()
+        FrmMDI.PnlIcerik.Controls.Add(frm)
+    End Sub
+
+    ''' <summary>
+    ''' On to the wizard's lesson music screen.
+    ''' </summary>
+    Private Sub Button146_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button146.Click
+        Dim frm As New FrmNewDersMuzikleri
+        frm.Dock = DockStyle.Fill
+        frm.Visible = True
+        frm.TopLevel = False
+        FrmMDI.PnlIcerik.Controls.Clear()
+        FrmMDI.PnlIcerik.Controls.Add(frm)
+    End Sub
+
+    ''' <summary>
+    ''' Locks the afternoon start pickers for lessons 2 to 15 while CheckBox78 is ticked. Button144
+    ''' stays enabled to fill the column.
+    ''' </summary>
+    Private Sub CheckBox78_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox78.CheckedChanged
+        If CheckBox78.Checked Then
+            Button143.Enabled = False
+            Button142.Enabled = False
+            Button141.Enabled = False
+            Button140.Enabled = False
+            Button139.Enabled = False
+            Button138.Enabled = False
+            Button137.Enabled = False
+            Button136.Enabled = False
+            Button135.Enabled = False
+            Button134.Enabled = False
+            Button133.Enabled = False
+            Button132.Enabled = False
+            Button131.Enabled = False
+            Button130.Enabled = False
+        ElseIf Not CheckBox78.Checked Then
+            Button143.Enabled = True
+            Button142.Enabled = True
+            Button141.Enabled = True
+            Button140.Enabled = True
+            Button139.Enabled = True
+            Button138.Enabled = True
+            Button137.Enabled = True
+            Button136.Enabled = True
+            Button135.Enabled = True
+            Button134.Enabled = True
+            Button133.Enabled = True
+            Button132.Enabled = True
+            Button131.Enabled = True
+            Button130.Enabled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same for the afternoon teacher pickers and CheckBox77. Button120 stays enabled.
+    ''' </summary>
+    Private Sub CheckBox77_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox77.CheckedChanged
+        If CheckBox77.Checked Then
+            Button119.Enabled = False
+            Button118.Enabled = False
+            Button117.Enabled = False
+            Button116.Enabled = False
+            Button115.Enabled = False
+            Button114.Enabled = False
+            Button113.Enabled = False
+            Button112.Enabled = False
+            Button111.Enabled = False
+            Button110.Enabled = False
+            Button109.Enabled = False
+            Button108.Enabled = False
+            Button107.Enabled = False
+            Button106.Enabled = False
+        ElseIf Not CheckBox77.Checked Then
+            Button119.Enabled = True
+            Button118.Enabled = True
+            Button117.Enabled = True
+            Button116.Enabled = True
+            Button115.Enabled = True
+            Button114.Enabled = True
+            Button113.Enabled = True
+            Button112.Enabled = True
+            Button111.Enabled = True
+            Button110.Enabled = True
+            Button109.Enabled = True
+            Button108.Enabled = True
+            Button107.Enabled = True
+            Button106.Enabled = True
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The "Tümünü Sil" buttons clear one column, boxes and stored values: Button52, Button49 and
+    ''' Button48 the morning start, teacher and end columns, Button78, Button50 and Button51 the
+    ''' afternoon ones.
+    ''' </summary>
+    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
+        TextBox1.Text = ""
+        TextBox4.Text = ""
+        TextBox7.Text = ""
+        TextBox10.Text = ""
+        TextBox13.Text = ""
+        TextBox16.Text = ""
+        TextBox19.Text = ""
+        TextBox22.Text = ""
+        TextBox25.Text = ""
+        TextBox28.Text = ""
+        TextBox31.Text = ""
+        TextBox34.Text = ""
+        TextBox37.Text = ""
+        TextBox40.Text = ""
+        TextBox43.Text = ""
+        TempGlobalMuzik.Sabahci_.Ders_1.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_2.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_3.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_4.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_5.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_6.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_7.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_8.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_9.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_10.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_11.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_12.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_13.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_14.Giris.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_15.Giris.Anons_ = ""
+    End Sub
+
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
+        TextBox2.Text = ""
+        TextBox5.Text = ""
+        TextBox8.Text = ""
+        TextBox11.Text = ""
+        TextBox14.Text = ""
+        TextBox17.Text = ""
+        TextBox20.Text = ""
+        TextBox23.Text = ""
+        TextBox26.Text = ""
+        TextBox29.Text = ""
+        TextBox32.Text = ""
+        TextBox35.Text = ""
+        TextBox38.Text = ""
+        TextBox41.Text = ""
+        TextBox44.Text = ""
+        TempGlobalMuzik.Sabahci_.Ders_1.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_2.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_3.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_4.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_5.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_6.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_7.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_8.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_9.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_10.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_11.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_12.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_13.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_14.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_15.Ogretmen.Anons_ = ""
+    End Sub
+
+    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
+        TextBox3.Text = ""
+        TextBox6.Text = ""
+        TextBox9.Text = ""
+        TextBox12.Text = ""
+        TextBox15.Text = ""
+        TextBox18.Text = ""
+        TextBox21.Text = ""
+        TextBox24.Text = ""
+        TextBox27.Text = ""
+        TextBox30.Text = ""
+        TextBox33.Text = ""
+        TextBox36.Text = ""
+        TextBox39.Text = ""
+        TextBox42.Text = ""
+        TextBox45.Text = ""
+        TempGlobalMuzik.Sabahci_.Ders_1.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_2.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_3.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_4.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_5.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_6.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_7.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_8.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_9.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_10.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_11.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_12.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_13.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_14.Cikis.Anons_ = ""
+        TempGlobalMuzik.Sabahci_.Ders_15.Cikis.Anons_ = ""
+    End Sub
+
+    Private Sub Button78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button78.Click
+        TextBox144.Text = ""
+        TextBox142.Text = ""
+        TextBox141.Text = ""
+        TextBox140.Text = ""
+        TextBox139.Text = ""
+        TextBox138.Text = ""
+        TextBox137.Text = ""
+        TextBox136.Text = ""
+        TextBox135.Text = ""
+        TextBox134.Text = ""
+        TextBox133.Text = ""
+        TextBox132.Text = ""
+        TextBox131.Text = ""
+        TextBox130.Text = ""
+        TextBox129.Text = ""
+        TempGlobalMuzik.Oglenci_.Ders_1.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_2.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_3.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_4.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_5.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_6.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_7.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_8.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_9.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_10.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_11.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_12.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_13.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_14.Giris.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_15.Giris.Anons_ = ""
+    End Sub
+
+    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
+        TextBox143.Text = ""
+        TextBox118.Text = ""
+        TextBox117.Text = ""
+        TextBox116.Text = ""
+        TextBox115.Text = ""
+        TextBox114.Text = ""
+        TextBox113.Text = ""
+        TextBox112.Text = ""
+        TextBox111.Text = ""
+        TextBox110.Text = ""
+        TextBox109.Text = ""
+        TextBox108.Text = ""
+        TextBox107.Text = ""
+        TextBox106.Text = ""
+        TextBox105.Text = ""
+        TempGlobalMuzik.Oglenci_.Ders_1.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_2.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_3.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_4.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_5.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_6.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_7.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_8.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_9.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_10.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_11.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_12.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_13.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_14.Ogretmen.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_15.Ogretmen.Anons_ = ""
+    End Sub
+
+    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
+        TextBox119.Text = ""
+        TextBox95.Text = ""
+        TextBox94.Text = ""
+        TextBox93.Text = ""
+        TextBox92.Text = ""
+        TextBox91.Text = ""
+        TextBox90.Text = ""
+        TextBox89.Text = ""
+        TextBox88.Text = ""
+        TextBox87.Text = ""
+        TextBox86.Text = ""
+        TextBox85.Text = ""
+        TextBox84.Text = ""
+        TextBox83.Text = ""
+        TextBox82.Text = ""
+        TempGlobalMuzik.Oglenci_.Ders_1.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_2.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_3.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_4.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_5.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_6.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_7.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_8.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_9.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_10.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_11.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_12.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_13.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_14.Cikis.Anons_ = ""
+        TempGlobalMuzik.Oglenci_.Ders_15.Cikis.Anons_ = ""
+    End Sub
+
 End Class
