@@ -260,6 +260,70 @@ Partial Public Class FrmDersMuzikleri
         KontroleBasla = True
     End Sub
 
+    ''' <summary>
+    ''' Shows the stored track of every lesson slot in its box, using the same box-to-slot pairs
+    ''' as the ParcaListesiDuzenle calls, read from globalMuzik.
+    ''' </summary>
     Private Sub MuziklerinTumunuGetir()
+        TextBox2.Text = globalMuzik.Sabahci_.Ders_1.Ogretmen.MuzikAdi_
+        TextBox5.Text = globalMuzik.Sabahci_.Ders_2.Ogretmen.MuzikAdi_
+        TextBox8.Text = globalMuzik.Sabahci_.Ders_3.Ogretmen.MuzikAdi_
+        TextBox11.Text = globalMuzik.Sabahci_.Ders_4.Ogretmen.MuzikAdi_
+        TextBox14.Text = globalMuzik.Sabahci_.Ders_5.Ogretmen.MuzikAdi_
+        TextBox17.Text = globalMuzik.Sabahci_.Ders_6.Ogretmen.MuzikAdi_
+        TextBox20.Text = globalMuzik.Sabahci_.Ders_7.Ogretmen.MuzikAdi_
+        TextBox23.Text = globalMuzik.Sabahci_.Ders_8.Ogretmen.MuzikAdi_
+        TextBox26.Text = globalMuzik.Sabahci_.Ders_9.Ogretmen.MuzikAdi_
+        TextBox29.Text = globalMuzik.Sabahci_.Ders_10.Ogretmen.MuzikAdi_
+        TextBox32.Text = globalMuzik.Sabahci_.Ders_11.Ogretmen.MuzikAdi_
+        TextBox35.Text = globalMuzik.Sabahci_.Ders_12.Ogretmen.MuzikAdi_
+        TextBox38.Text = globalMuzik.Sabahci_.Ders_13.Ogretmen.MuzikAdi_
+        TextBox41.Text = globalMuzik.Sabahci_.Ders_14.Ogretmen.MuzikAdi_
+        TextBox44.Text = globalMuzik.Sabahci_.Ders_15.Ogretmen.MuzikAdi_
+        TextBox3.Text = globalMuzik.Sabahci_.Ders_1.Cikis.MuzikAdi_
+        TextBox6.Text = globalMuzik.Sabahci_.Ders_2.Cikis.MuzikAdi_
+        TextBox9.Text = globalMuzik.Sabahci_.Ders_3.Cikis.MuzikAdi_
+        TextBox12.Text = globalMuzik.Sabahci_.Ders_4.Cikis.MuzikAdi_
+        TextBox15.Text = globalMuzik.Sabahci_.Ders_5.Cikis.MuzikAdi_
+        TextBox18.Text = globalMuzik.Sabahci_.Ders_6.Cikis.MuzikAdi_
+        TextBox21.Text = globalMuzik.Sabahci_.Ders_7.Cikis.MuzikAdi_
+        TextBox24.Text = globalMuzik.Sabahci_.Ders_8.Cikis.MuzikAdi_
+        TextBox27.Text = globalMuzik.Sabahci_.Ders_9.Cikis.MuzikAdi_
+        TextBox30.Text = globalMuzik.Sabahci_.Ders_10.Cikis.MuzikAdi_
+        TextBox33.Text = globalMuzik.Sabahci_.Ders_11.Cikis.MuzikAdi_
+        TextBox36.Text = globalMuzik.Sabahci_.Ders_12.Cikis.MuzikAdi_
+        TextBox39.Text = globalMuzik.Sabahci_.Ders_13.Cikis.MuzikAdi_
+        TextBox42.Text = globalMuzik.Sabahci_.Ders_14.Cikis.MuzikAdi_
+        TextBox45.Text = globalMuzik.Sabahci_.Ders_15.Cikis.MuzikAdi_
+        TextBox143.Text = globalMuzik.Oglenci_.Ders_1.Ogretmen.MuzikAdi_
+        TextBox118.Text = globalMuzik.Oglenci_.Ders_2.Ogretmen.MuzikAdi_
+        TextBox117.Text = globalMuzik.Oglenci_.Ders_3.Ogretmen.MuzikAdi_
+        TextBox116.Text = globalMuzik.Oglenci_.Ders_4.Ogretmen.MuzikAdi_
+        TextBox115.Text = globalMuzik.Oglenci_.Ders_5.Ogretmen.MuzikAdi_
+        TextBox114.Text = globalMuzik.Oglenci_.Ders_6.Ogretmen.MuzikAdi_
+        TextBox113.Text = globalMuzik.Oglenci_.Ders_7.Ogretmen.MuzikAdi_
+        TextBox112.Text = globalMuzik.Oglenci_.Ders_8.Ogretmen.MuzikAdi_
+        TextBox111.Text = globalMuzik.Oglenci_.Ders_9.Ogretmen.MuzikAdi_
+        TextBox110.Text = globalMuzik.Oglenci_.Ders_10.Ogretmen.MuzikAdi_
+        TextBox109.Text = globalMuzik.Oglenci_.Ders_11.Ogretmen.MuzikAdi_
+        TextBox108.Text = globalMuzik.Oglenci_.Ders_12.Ogretmen.MuzikAdi_
+        TextBox107.Text = globalMuzik.Oglenci_.Ders_13.Ogretmen.MuzikAdi_
+        TextBox106.Text = globalMuzik.Oglenci_.Ders_14.Ogretmen.MuzikAdi_
+        TextBox105.Text = globalMuzik.Oglenci_.Ders_15.Ogretmen.MuzikAdi_
+        TextBox119.Text = globalMuzik.Oglenci_.Ders_1.Cikis.MuzikAdi_
+        TextBox95.Text = globalMuzik.Oglenci_.Ders_2.Cikis.MuzikAdi_
+        TextBox94.Text = globalMuzik.Oglenci_.Ders_3.Cikis.MuzikAdi_
+        TextBox93.Text = globalMuzik.Oglenci_.Ders_4.Cikis.MuzikAdi_
+        TextBox92.Text = globalMuzik.Oglenci_.Ders_5.Cikis.MuzikAdi_
+        TextBox91.Text = globalMuzik.Oglenci_.Ders_6.Cikis.MuzikAdi_
+        TextBox90.Text = globalMuzik.Oglenci_.Ders_7.Cikis.MuzikAdi_
+        TextBox89.Text = globalMuzik.Oglenci_.Ders_8.Cikis.MuzikAdi_
+        TextBox88.Text = globalMuzik.Oglenci_.Ders_9.Cikis.MuzikAdi_
+        TextBox87.Text = globalMuzik.Oglenci_.Ders_10.Cikis.MuzikAdi_
+        TextBox86.Text = globalMuzik.Oglenci_.Ders_11.Cikis.MuzikAdi_
+        TextBox85.Text = globalMuzik.Oglenci_.Ders_12.Cikis.MuzikAdi_
+        TextBox84.Text = globalMuzik.Oglenci_.Ders_13.Cikis.MuzikAdi_
+        TextBox83.Text = globalMuzik.Oglenci_.Ders_14.Cikis.MuzikAdi_
+        TextBox82.Text = globalMuzik.Oglenci_.Ders_15.Cikis.MuzikAdi_
     End Sub
 End Class

@@ -272,6 +272,70 @@ Partial Public Class FrmNewDersMuzikleri
     ''' </summary>
     Friend WithEvents CmbTenefusSes As System.Windows.Forms.ComboBox
     Friend WithEvents CmbDersSaatiSes As System.Windows.Forms.ComboBox
+    ''' <summary>
+    ''' Shows the stored track of every lesson slot in its box, using the same box-to-slot pairs
+    ''' as the ParcaListesiDuzenle calls, read from TempGlobalMuzik.
+    ''' </summary>
     Private Sub MuziklerinTumunuGetir()
+        TextBox2.Text = TempGlobalMuzik.Sabahci_.Ders_1.Ogretmen.MuzikAdi_
+        TextBox5.Text = TempGlobalMuzik.Sabahci_.Ders_2.Ogretmen.MuzikAdi_
+        TextBox8.Text = TempGlobalMuzik.Sabahci_.Ders_3.Ogretmen.MuzikAdi_
+        TextBox11.Text = TempGlobalMuzik.Sabahci_.Ders_4.Ogretmen.MuzikAdi_
+        TextBox14.Text = TempGlobalMuzik.Sabahci_.Ders_5.Ogretmen.MuzikAdi_
+        TextBox17.Text = TempGlobalMuzik.Sabahci_.Ders_6.Ogretmen.MuzikAdi_
+        TextBox20.Text = TempGlobalMuzik.Sabahci_.Ders_7.Ogretmen.MuzikAdi_
+        TextBox23.Text = TempGlobalMuzik.Sabahci_.Ders_8.Ogretmen.MuzikAdi_
+        TextBox26.Text = TempGlobalMuzik.Sabahci_.Ders_9.Ogretmen.MuzikAdi_
+        TextBox29.Text = TempGlobalMuzik.Sabahci_.Ders_10.Ogretmen.MuzikAdi_
+        TextBox32.Text = TempGlobalMuzik.Sabahci_.Ders_11.Ogretmen.MuzikAdi_
+        TextBox35.Text = TempGlobalMuzik.Sabahci_.Ders_12.Ogretmen.MuzikAdi_
+        TextBox38.Text = TempGlobalMuzik.Sabahci_.Ders_13.Ogretmen.MuzikAdi_
+        TextBox41.Text = TempGlobalMuzik.Sabahci_.Ders_14.Ogretmen.MuzikAdi_
+        TextBox44.Text = TempGlobalMuzik.Sabahci_.Ders_15.Ogretmen.MuzikAdi_
+        TextBox3.Text = TempGlobalMuzik.Sabahci_.Ders_1.Cikis.MuzikAdi_
+        TextBox6.Text = TempGlobalMuzik.Sabahci_.Ders_2.Cikis.MuzikAdi_
+        TextBox9.Text = TempGlobalMuzik.Sabahci_.Ders_3.Cikis.MuzikAdi_
+        TextBox12.Text = TempGlobalMuzik.Sabahci_.Ders_4.Cikis.MuzikAdi_
+        TextBox15.Text = TempGlobalMuzik.Sabahci_.Ders_5.Cikis.MuzikAdi_
+        TextBox18.Text = TempGlobalMuzik.Sabahci_.Ders_6.Cikis.MuzikAdi_
+        TextBox21.Text = TempGlobalMuzik.Sabahci_.Ders_7.Cikis.MuzikAdi_
+        TextBox24.Text = TempGlobalMuzik.Sabahci_.Ders_8.Cikis.MuzikAdi_
+        TextBox27.Text = TempGlobalMuzik.Sabahci_.Ders_9.Cikis.MuzikAdi_
+        TextBox30.Text = TempGlobalMuzik.Sabahci_.Ders_10.Cikis.MuzikAdi_
+        TextBox33.Text = TempGlobalMuzik.Sabahci_.Ders_11.Cikis.MuzikAdi_
+        TextBox36.Text = TempGlobalMuzik.Sabahci_.Ders_12.Cikis.MuzikAdi_
+        TextBox39.Text = TempGlobalMuzik.Sabahci_.Ders_13.Cikis.MuzikAdi_
+        TextBox42.Text = TempGlobalMuzik.Sabahci_.Ders_14.Cikis.MuzikAdi_
+        TextBox45.Text = TempGlobalMuzik.Sabahci_.Ders_15.Cikis.MuzikAdi_
+        TextBox143.Text = TempGlobalMuzik.Oglenci_.Ders_1.Ogretmen.MuzikAdi_
+        TextBox118.Text = TempGlobalMuzik.Oglenci_.Ders_2.Ogretmen.MuzikAdi_
+        TextBox117.Text = TempGlobalMuzik.Oglenci_.Ders_3.Ogretmen.MuzikAdi_
+        TextBox116.Text = TempGlobalMuzik.Oglenci_.Ders_4.Ogretmen.MuzikAdi_
+        TextBox115.Text = TempGlobalMuzik.Oglenci_.Ders_5.Ogretmen.MuzikAdi_
+        TextBox114.Text = TempGlobalMuzik.Oglenci_.Ders_6.Ogretmen.MuzikAdi_
+        TextBox113.Text = TempGlobalMuzik.Oglenci_.Ders_7.Ogretmen.MuzikAdi_
+        TextBox112.Text = TempGlobalMuzik.Oglenci_.Ders_8.Ogretmen.MuzikAdi_
+        TextBox111.Text = TempGlobalMuzik.Oglenci_.Ders_9.Ogretmen.MuzikAdi_
+        TextBox110.Text = TempGlobalMuzik.Oglenci_.Ders_10.Ogretmen.MuzikAdi_
+        TextBox109.Text = TempGlobalMuzik.Oglenci_.Ders_11.Ogretmen.MuzikAdi_
+        TextBox108.Text = TempGlobalMuzik.Oglenci_.Ders_12.Ogretmen.MuzikAdi_
+        TextBox107.Text = TempGlobalMuzik.Oglenci_.Ders_13.Ogretmen.MuzikAdi_
+        TextBox106.Text = TempGlobalMuzik.Oglenci_.Ders_14.Ogretmen.MuzikAdi_
+        TextBox105.Text = TempGlobalMuzik.Oglenci_.Ders_15.Ogretmen.MuzikAdi_
+        TextBox119.Text = TempGlobalMuzik.Oglenci_.Ders_1.Cikis.MuzikAdi_
+        TextBox95.Text = TempGlobalMuzik.Oglenci_.Ders_2.Cikis.MuzikAdi_
+        TextBox94.Text = TempGlobalMuzik.Oglenci_.Ders_3.Cikis.MuzikAdi_
+        TextBox93.Text = TempGlobalMuzik.Oglenci_.Ders_4.Cikis.MuzikAdi_
+        TextBox92.Text = TempGlobalMuzik.Oglenci_.Ders_5.Cikis.MuzikAdi_
+        TextBox91.Text = TempGlobalMuzik.Oglenci_.Ders_6.Cikis.MuzikAdi_
+        TextBox90.Text = TempGlobalMuzik.Oglenci_.Ders_7.Cikis.MuzikAdi_
+        TextBox89.Text = TempGlobalMuzik.Oglenci_.Ders_8.Cikis.MuzikAdi_
+        TextBox88.Text = TempGlobalMuzik.Oglenci_.Ders_9.Cikis.MuzikAdi_
+        TextBox87.Text = TempGlobalMuzik.Oglenci_.Ders_10.Cikis.MuzikAdi_
+        TextBox86.Text = TempGlobalMuzik.Oglenci_.Ders_11.Cikis.MuzikAdi_
+        TextBox85.Text = TempGlobalMuzik.Oglenci_.Ders_12.Cikis.MuzikAdi_
+        TextBox84.Text = TempGlobalMuzik.Oglenci_.Ders_13.Cikis.MuzikAdi_
+        TextBox83.Text = TempGlobalMuzik.Oglenci_.Ders_14.Cikis.MuzikAdi_
+        TextBox82.Text = TempGlobalMuzik.Oglenci_.Ders_15.Cikis.MuzikAdi_
     End Sub
 End Class
