@@ -591,7 +591,7 @@ Partial Public Class FrmNewDersMuzikleri
     ''' page fills it. Dock Fill makes it size with the panel.
     ''' </summary>
     Private Sub Button48_Click(sender As Object, e As EventArgs) Handles Button48.Click
-        Dim FrmAnons As New FrmAnonsYayinlari
+        Dim FrmAnons As New FrmNewAnonsYayinlari
         FrmAnons.Dock = DockStyle.Fill
         FrmAnons.Visible = True
         FrmAnons.TopLevel = False
