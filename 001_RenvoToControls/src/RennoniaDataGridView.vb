@@ -325,9 +325,9 @@ Public Class RennoniaDataGridView : Inherits System.Windows.Forms.DataGridView
         Dim cellIndex As Integer = CurrentCell.ColumnIndex
         Dim rowIndex As Integer = CurrentCell.RowIndex
         On Error Resume Next
-        ' With 3 columns shown, column indexes 0 to 2 move Right; index 3 or more wraps to the
+        ' With 3 columns shown, column indexes 0 and 1 move Right; the last one wraps to the
         ' first column of the next row, except on the last shown row.
-        If (cellIndex < Me.DisplayedColumnCount(False)) OrElse (rowIndex = Me.DisplayedRowCount(False) - 1) Then
+        If (cellIndex < Me.DisplayedColumnCount(False) - 1) OrElse (rowIndex = Me.DisplayedRowCount(False) - 1) Then
 
             Me.ProcessDataGridViewKey(New KeyEventArgs(Keys.Right))
         Else

@@ -67,6 +67,8 @@ Public Class IzgaraTestleri
             g.CurrentCell = g.Item(0, 1)
             Assert.True(g.Tus(Keys.Return))
             Assert.Equal(New Point(1, 1), g.CurrentCellAddress)
+            Assert.True(g.Tus(Keys.Return))
+            Assert.Equal(New Point(0, 2), g.CurrentCellAddress)
         End Using
     End Sub
 End Class
