@@ -1,0 +1,218 @@
+Imports System.IO
+Imports JalreRix
+
+''' <summary>
+''' The settings side of the program: the program list, the new-program wizard, the edit chain, the
+''' music lists and the checks their screens make, each reached from the main window as a user would.
+''' </summary>
+Public Class ProgramTestleri
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' The wizard and the edit chain disable the main window's buttons until they end.
+        Ana.GosterGizle(True, True)
+        Temizle()
+    End Sub
+
+    <Fact>
+    Public Sub ProgramListesi_SilerAmaAktifProgramiKorur()
+        Baslat(BugunkuProgram("[Program_1]", "Sil=0", "ListeAdi=Program 1", "Etiket=Akşam"))
+        Ana.BtnAyarlar.PerformClick()
+        Dim liste = Ekran(Of FrmCalmaListesi)()
+        Assert.Equal({"Program 0  -  Sabah", "Program 1  -  Akşam"}, liste.lstListe.Items.Cast(Of String))
+        liste.lstListe.SelectedIndex = 1
+        Assert.Contains("Programı Silmek İstiyormusunuz", Diyalog(Sub() liste.BtnProgramSil.PerformClick(), "Yes"))
+        Assert.DoesNotContain("[Program_1]", File.ReadAllText(MuzikIni))
+        liste.lstListe.SelectedIndex = 0
+        Assert.Contains("Aktif Program Silinemez", Diyalog(Sub() liste.BtnProgramSil.PerformClick()))
+        Assert.Contains("[Program_0]", File.ReadAllText(MuzikIni))
+        Assert.Single(liste.lstListe.Items)
+    End Sub
+
+    <Fact>
+    Public Sub ProgramListesi_SecmedenDuzenleUyarir()
+        Baslat(BugunkuProgram())
+        Ana.BtnAyarlar.PerformClick()
+        Dim liste = Ekran(Of FrmCalmaListesi)()
+        Assert.Contains("Güncelleme Yapacağınız Programı Seçiniz", Diyalog(Sub() liste.BtnProgramDuzenle.PerformClick()))
+        Assert.Same(liste, Ana.PnlIcerik.Controls(0))
+    End Sub
+
+    <Fact>
+    Public Sub YeniProgram_SihirbazSonundaKaydedilirVeAnaEkranaDoner()
+        Baslat(BugunkuProgram())
+        Dim ayar = YeniProgramAyarlari()
+        Dim bugun = Date.Now.ToString("dddd")
+        ayar.TxtEtiket.Text = "Öğle"
+        ayar.CmbCalmaTipi.SelectedIndex = 0
+        ayar.CmbGun.SelectedIndex = ayar.CmbGun.Items.IndexOf(bugun)
+        ayar.BtnEkleCikar.PerformClick()
+        ayar.BtnKaydet.PerformClick()
+        Assert.Equal("Öğle", Deger("Program_1", "Etiket"))
+        Assert.Equal("Gün", Deger("Program_1", "CalmaTipi"))
+        Assert.Equal(bugun, Deger("Program_1", "CalmaZamani"))
+        Assert.IsType(Of FrmAktifListe)(Ana.PnlIcerik.Controls(0))
+        Assert.Equal("Uzman Zil - Aktif Program: Öğle", Ana.Text)
+    End Sub
+
+    <Fact>
+    Public Sub YeniProgram_IptalYeniBolumuSiler()
+        Baslat(BugunkuProgram())
+        Ana.BtnAyarlar.PerformClick()
+        Ekran(Of FrmCalmaListesi)().BtnYeniProgram.PerformClick()
+        Assert.Contains("[Program_1]", File.ReadAllText(MuzikIni))
+        Ekran(Of FrmNewDersSaatleri)().Button48.PerformClick()
+        Assert.DoesNotContain("[Program_1]", File.ReadAllText(MuzikIni))
+        Assert.Equal("0", Deger("Genel_Ayarlar", "Son_Liste"))
+        Assert.Single(Ekran(Of FrmCalmaListesi)().lstListe.Items)
+    End Sub
+
+    <Fact>
+    Public Sub ProgramDuzenle_SaatZilVeMuzikEkranlariSirayla()
+        Baslat(BugunkuProgram("Sabahci_Ders_9_Ogrenci_Zili_Giris=zil.wav", "[ParcaListesi1]", "Sil=0", "ParcaListesiAdi=Parça Listesi 1"))
+        Dim saat = ProgramiDuzenle()
+        saat.txtS011.Text = "08:30"
+        Assert.Equal("08:30", Deger("Program_0", "Sabahci_Ders_1_Ogrenci_Zili_Giris_Saat"))
+        saat.Button47.PerformClick()
+        ' Tümünü Sil empties the morning entry bells.
+        Dim zil = Ekran(Of FrmDersZilleri)()
+        zil.Button78.PerformClick()
+        Assert.Equal("", Deger("Program_0", "Sabahci_Ders_9_Ogrenci_Zili_Giris"))
+        zil.Button47.PerformClick()
+        zil.Button49.PerformClick()
+        Dim anons = Ekran(Of FrmAnonsYayinlari)()
+        anons.BtnIleri.PerformClick()
+        anons.Button47.PerformClick()
+        ' Tümüne Uygula: the list picked for lesson 1 goes to all fifteen lessons.
+        Dim muzik = Ekran(Of FrmDersMuzikleri)()
+        muzik.CheckBox74.Checked = True
+        Modal(Of FrmGenelParcaListesi)(Sub() muzik.Button2.PerformClick(),
+                                       Sub(f)
+                                           f.LstParcaList.SelectedIndex = 0
+                                           f.BtnKaydet.PerformClick()
+                                       End Sub)
+        Assert.Equal("ParcaListesi1", Deger("Program_0", "Sabahci_Ders_15_Ogretmen_Zili_Muzik"))
+        muzik.Button47.PerformClick()
+        muzik.Button4.PerformClick()
+        Assert.Equal("Sabah", Ekran(Of FrmProgramAyarlari)().TxtEtiket.Text)
+        Assert.Null(Hata)
+    End Sub
+
+    <Fact>
+    Public Sub ParcaListeleri_EklenirSilinirSecilirParcaCikarilir()
+        Baslat("[Genel_Ayarlar]" & vbLf & "Son_Parca=1" & vbLf & "[ParcaListesi1]" & vbLf & "Sil=0" & vbLf & "ParcaListesiAdi=Parça Listesi 1" & vbLf &
+               "ParcaSayisi=2" & vbLf & "Muzik0=a.wav" & vbLf & "Muzik1=b.wav" & vbLf)
+        Dim listeler As New FrmGenelParcaListesi
+        listeler.Show()
+        listeler.BtnEkle.PerformClick()
+        Assert.Equal({"Parça Listesi 1", "Parça Listesi 2"}, listeler.LstParcaList.Items.Cast(Of String))
+        listeler.LstParcaList.SelectedIndex = 1
+        Diyalog(Sub() listeler.BtnSil.PerformClick(), "Yes")
+        Assert.DoesNotContain("[ParcaListesi2]", File.ReadAllText(MuzikIni))
+        listeler.LstParcaList.SelectedIndex = 0
+        listeler.BtnKaydet.PerformClick()
+        Assert.Equal("ParcaListesi1", listeler.SecilenListe)
+
+        Dim parcalar As New FrmGenelParcaListesiDuzenle With {.DuzenlenecekParcaListesi = "ParcaListesi1"}
+        parcalar.Show()
+        parcalar.LstMuzikList.SelectedIndex = 0
+        Diyalog(Sub() parcalar.BtnSil.PerformClick(), "Yes")
+        parcalar.Close()
+        Assert.Equal("1", Deger("ParcaListesi1", "ParcaSayisi"))
+        Assert.Equal("b.wav", Deger("ParcaListesi1", "Muzik0"))
+        Assert.Equal("", Deger("ParcaListesi1", "Muzik1"))
+    End Sub
+
+    <Fact>
+    Public Sub SaatKutulari_24Ve60YuvarlanirEksikGirisBosaltilir()
+        Baslat(BugunkuProgram())
+        Dim saat = ProgramiDuzenle()
+        saat.txtS011.Text = "24:15"
+        Assert.Equal("00:15", saat.txtS011.Text)
+        Assert.Equal("00:15", Deger("Program_0", "Sabahci_Ders_1_Ogrenci_Zili_Giris_Saat"))
+        saat.MaskedTextBox72.Text = "09:60"
+        Assert.Equal("10:00", saat.MaskedTextBox72.Text)
+        Assert.Equal("10:00", Deger("Program_0", "Oglenci_Ders_1_Ogrenci_Zili_Giris_Saat"))
+        ' A time out of range, or one that cannot be read, sends the box back to its empty mask.
+        saat.txtS011.Text = "25:00"
+        Assert.Equal("  :", saat.txtS011.Text)
+        saat.txtS011.Text = "08:3"
+        Assert.Equal("  :", saat.txtS011.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ProgramAyarlari_EksikAyarlaKaydetmez()
+        Baslat(BugunkuProgram())
+        Dim ayar = YeniProgramAyarlari()
+        ayar.BtnKaydet.PerformClick()
+        Assert.Equal("Programın Tanımlayıcı Etiketi Boş Bırakılamaz", ayar.ErrBosBirakilamaz.GetError(ayar.TxtEtiket))
+        Assert.Equal("Çalma Tipi Seçimi Yapmadanız", ayar.ErrBosBirakilamaz.GetError(ayar.CmbCalmaTipi))
+        ayar.TxtEtiket.Text = "Sınav"
+        ayar.CmbCalmaTipi.SelectedIndex = 0
+        Assert.Contains("Çalma Zamanı Seçmeden Ayarları Kaydedemezsiniz", Diyalog(Sub() ayar.BtnKaydet.PerformClick()))
+        ayar.CmbCalmaTipi.SelectedIndex = 2
+        ayar.CalBaslangic.SetDate(Date.Today.AddDays(7))
+        Assert.Contains("Tarih Aralığı Uygulamak İçin 2 Tarih Seçmelisiniz", Diyalog(Sub() ayar.BtnKaydet.PerformClick()))
+        ayar.CalBitis.SetDate(Date.Today)
+        Assert.Contains("Bitiş Tarihinden", Diyalog(Sub() ayar.BtnKaydet.PerformClick()))
+        Assert.Equal("", Deger("Program_1", "Etiket"))
+        Assert.Same(ayar, Ana.PnlIcerik.Controls(0))
+    End Sub
+
+    ''' <summary>
+    ''' The screen hosted in the main window's panel. The program sets Visible before TopLevel =
+    ''' False, and Mono's Form hides itself again on that TopLevel change; it is shown here as
+    ''' Windows shows it, so that its buttons can be clicked.
+    ''' </summary>
+    Private Function Ekran(Of T As Form)() As T
+        Dim f = Assert.IsType(Of T)(Ana.PnlIcerik.Controls(0))
+        f.Visible = True
+        Return f
+    End Function
+
+    Private Function Deger(ByVal bolum As String, ByVal anahtar As String) As String
+        Return CStr(mdlGlobal.iniOkuMuzik(bolum, anahtar))
+    End Function
+
+    ''' <summary>Program list → Program_0 → Program Düzenle: the edit chain's first screen.</summary>
+    Private Function ProgramiDuzenle() As FrmDersSaatleri
+        Ana.BtnAyarlar.PerformClick()
+        Dim liste = Ekran(Of FrmCalmaListesi)()
+        liste.lstListe.SelectedIndex = 0
+        liste.BtnProgramDuzenle.PerformClick()
+        Return Ekran(Of FrmDersSaatleri)()
+    End Function
+
+    ''' <summary>Yeni Program, then İleri through the wizard's screens to its last one.</summary>
+    Private Function YeniProgramAyarlari() As FrmProgramAyarlari
+        Ana.BtnAyarlar.PerformClick()
+        Ekran(Of FrmCalmaListesi)().BtnYeniProgram.PerformClick()
+        Ekran(Of FrmNewDersSaatleri)().Button49.PerformClick()
+        ' Each screen shows its morning panel first; its İleri there opens the afternoon panel.
+        Dim zil = Ekran(Of FrmNewDersZilleri)()
+        zil.Button47.PerformClick()
+        zil.Button49.PerformClick()
+        Dim anons = Ekran(Of FrmNewAnonsYayinlari)()
+        anons.Button47.PerformClick()
+        anons.Button146.PerformClick()
+        Dim muzik = Ekran(Of FrmNewDersMuzikleri)()
+        muzik.Button49.PerformClick()
+        muzik.Button4.PerformClick()
+        Return Ekran(Of FrmProgramAyarlari)()
+    End Function
+
+    ''' <summary>Runs the action; the first modal T it opens is handed to cevap.</summary>
+    Private Sub Modal(Of T As Form)(ByVal islem As Action, ByVal cevap As Action(Of T))
+        Dim zaman As New Timer With {.Interval = 50}
+        AddHandler zaman.Tick, Sub()
+                                   Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                   If f IsNot Nothing Then
+                                       zaman.Stop()
+                                       cevap(f)
+                                   End If
+                               End Sub
+        zaman.Start()
+        islem()
+        zaman.Stop()
+    End Sub
+End Class
