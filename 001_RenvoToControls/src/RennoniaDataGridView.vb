@@ -276,6 +276,8 @@ Public Class RennoniaDataGridView : Inherits System.Windows.Forms.DataGridView
 
                 Case Keys.D9
 
+                Case Keys.Space
+
                 Case Else
                     Return True
             End Select

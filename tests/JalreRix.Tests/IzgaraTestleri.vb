@@ -45,6 +45,7 @@ Public Class IzgaraTestleri
             Assert.Equal(g.DefaultCellStyle.BackColor, g.Rows(1).DefaultCellStyle.BackColor)
 
             g.CurrentCell = g.Item("Ad", 2)
+            g.NumarikKolon = True
             g.Tus(Keys.Space)
             Assert.Equal({2}, g.SeciliSatirlar.Cast(Of DataGridViewRow).Select(Function(s) s.Index))
 
