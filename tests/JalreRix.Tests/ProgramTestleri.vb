@@ -159,6 +159,26 @@ Public Class ProgramTestleri
         Assert.Same(ayar, Ana.PnlIcerik.Controls(0))
     End Sub
 
+
+    <Fact>
+    Public Sub Seciciler_BaskaKlasordekiDosyayiKopyalarAdiniSaklar()
+        Baslat(BugunkuProgram())
+        Dim kaynak = Path.Combine(Path.GetTempPath(), "JalreRixSecim")
+        Wav(Path.Combine(kaynak, "giris.wav"), 0.1)
+        Wav(Path.Combine(kaynak, "duyuru.wav"), 0.1)
+        ProgramiDuzenle().Button47.PerformClick()
+        Dim zil = Ekran(Of FrmDersZilleri)()
+        DosyaSec(Sub() zil.Button1.PerformClick(), Path.Combine(kaynak, "giris.wav"))
+        Assert.Equal("giris.wav", Deger("Program_0", "Sabahci_Ders_1_Ogrenci_Zili_Giris"))
+        Assert.True(File.Exists(Path.Combine(Klasor, "Müzikler", "Müzikler", "giris.wav")))
+        zil.Button47.PerformClick()
+        zil.Button49.PerformClick()
+        DosyaSec(Sub() Ekran(Of FrmAnonsYayinlari)().Button1.PerformClick(), Path.Combine(kaynak, "duyuru.wav"))
+        Assert.Equal("duyuru.wav", Deger("Program_0", "Sabahci_Ders_1_Ogrenci_Zili_Giris_Anons"))
+        Assert.True(File.Exists(Path.Combine(Klasor, "Müzikler", "Anonslar", "duyuru.wav")))
+        Directory.Delete(kaynak, True)
+    End Sub
+
     ''' <summary>
     ''' The screen hosted in the main window's panel. The program sets Visible before TopLevel =
     ''' False, and Mono's Form hides itself again on that TopLevel change; it is shown here as
@@ -215,4 +235,21 @@ Public Class ProgramTestleri
         islem()
         zaman.Stop()
     End Sub
+    ''' <summary>Runs the action; the file dialog it opens is given the path and confirmed.</summary>
+    Private Sub DosyaSec(ByVal islem As Action, ByVal yol As String)
+        Modal(Of Form)(islem, Sub(f)
+                                  Dim kutular = Alt(f)
+                                  kutular.OfType(Of ComboBox)().First(Function(k) k.DropDownStyle = ComboBoxStyle.DropDown).Text = yol
+                                  kutular.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                              End Sub)
+    End Sub
+
+    Private Function Alt(ByVal c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each x As Control In c.Controls
+            l.Add(x)
+            l.AddRange(Alt(x))
+        Next
+        Return l
+    End Function
 End Class
