@@ -221,20 +221,6 @@ Public Class ProgramTestleri
         Return Ekran(Of FrmProgramAyarlari)()
     End Function
 
-    ''' <summary>Runs the action; the first modal T it opens is handed to cevap.</summary>
-    Private Sub Modal(Of T As Form)(ByVal islem As Action, ByVal cevap As Action(Of T))
-        Dim zaman As New Timer With {.Interval = 50}
-        AddHandler zaman.Tick, Sub()
-                                   Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible)
-                                   If f IsNot Nothing Then
-                                       zaman.Stop()
-                                       cevap(f)
-                                   End If
-                               End Sub
-        zaman.Start()
-        islem()
-        zaman.Stop()
-    End Sub
     ''' <summary>Runs the action; the file dialog it opens is given the path and confirmed.</summary>
     Private Sub DosyaSec(ByVal islem As Action, ByVal yol As String)
         Modal(Of Form)(islem, Sub(f)
@@ -243,13 +229,4 @@ Public Class ProgramTestleri
                                   kutular.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
                               End Sub)
     End Sub
-
-    Private Function Alt(ByVal c As Control) As List(Of Control)
-        Dim l As New List(Of Control)
-        For Each x As Control In c.Controls
-            l.Add(x)
-            l.AddRange(Alt(x))
-        Next
-        Return l
-    End Function
 End Class

@@ -68,43 +68,47 @@ Public Module Yardimci
     ''' <summary>Runs the action; the first modal window it opens is answered with the button text given.</summary>
     Public Function Diyalog(ByVal islem As Action, Optional ByVal cevap As String = Nothing) As String
         Dim metin As String = Nothing
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   If f.Modal Then
-                                       t.Stop()
-                                       metin = f.Text & "|" & String.Join("|", Metinler(f))
-                                       Dim b = Dugme(f, cevap)
-                                       If b IsNot Nothing Then b.PerformClick() Else f.Close()
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        islem()
-        t.Stop()
+        Modal(Of Form)(islem, Sub(f)
+                                  Dim kontroller = Alt(f)
+                                  metin = String.Join("|", Metinler(f).Concat(kontroller.SelectMany(AddressOf Metinler)))
+                                  Dim b = kontroller.OfType(Of Button)().FirstOrDefault(Function(x) cevap IsNot Nothing AndAlso x.Text.Replace("&", "") = cevap)
+                                  If b IsNot Nothing Then b.PerformClick() Else f.Close()
+                              End Sub)
         Return metin
     End Function
 
-    Private Function Metinler(ByVal c As Control) As IEnumerable(Of String)
-        Dim l As New List(Of String) From {c.Text}
-        ' A message box draws its message itself; it keeps it in a field of its own.
-        For Each a In c.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            If a.FieldType Is GetType(String) Then l.Add(CStr(a.GetValue(c)))
-        Next
+    ''' <summary>Runs the action; the first modal T it opens is handed to cevap.</summary>
+    Public Sub Modal(Of T As Form)(ByVal islem As Action, ByVal cevap As Action(Of T))
+        Dim zaman As New Timer With {.Interval = 50}
+        AddHandler zaman.Tick, Sub()
+                                   Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                   If f IsNot Nothing Then
+                                       zaman.Stop()
+                                       cevap(f)
+                                   End If
+                               End Sub
+        zaman.Start()
+        islem()
+        zaman.Stop()
+    End Sub
+
+    ''' <summary>Every control inside c, at any depth.</summary>
+    Public Function Alt(ByVal c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
         For Each x As Control In c.Controls
-            l.AddRange(Metinler(x))
+            l.Add(x)
+            l.AddRange(Alt(x))
         Next
         Return l
     End Function
 
-    Private Function Dugme(ByVal c As Control, ByVal metin As String) As Button
-        For Each x As Control In c.Controls
-            If TypeOf x Is Button AndAlso metin IsNot Nothing AndAlso x.Text.Replace("&", "") = metin Then Return x
-            Dim b = Dugme(x, metin)
-            If b IsNot Nothing Then Return b
+    ''' <summary>A control's text, and the private strings a message box draws its message from.</summary>
+    Private Function Metinler(ByVal c As Control) As IEnumerable(Of String)
+        Dim l As New List(Of String) From {c.Text}
+        For Each a In c.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If a.FieldType Is GetType(String) Then l.Add(CStr(a.GetValue(c)))
         Next
-        Return Nothing
+        Return l
     End Function
 
     ''' <summary>A silent 16-bit mono WAV of the given length.</summary>
