@@ -182,10 +182,10 @@ Partial Public Class FrmAnonsYayinlari
     Private Sub BtnGeri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGeri.Click
         Dim frm As New FrmDersZilleri
         frm.Dock = DockStyle.Fill
-        frm.Visible = True
         ' A Form must have TopLevel set to False before it can be added to another control's
         ' Controls; adding a top-level form there throws. Dock Fill then sizes it to the panel.
         frm.TopLevel = False
+        frm.Visible = True
         ' Clear removes whatever screen the panel holds, without disposing it, so only the new
         ' form remains in the panel.
         FrmMDI.PnlIcerik.Controls.Clear()
@@ -198,8 +198,8 @@ Partial Public Class FrmAnonsYayinlari
     Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
         Dim frm As New FrmDersMuzikleri
         frm.Dock = DockStyle.Fill
-        frm.Visible = True
         frm.TopLevel = False
+        frm.Visible = True
         FrmMDI.PnlIcerik.Controls.Clear()
         FrmMDI.PnlIcerik.Controls.Add(frm)
     End Sub

@@ -91,10 +91,10 @@ Public Class FrmCalmaListesi
             iniYazMuzik("Genel_Ayarlar", "Son_Liste", SLSave)
             Dim ofrm As New FrmNewDersSaatleri
             ofrm.Dock = DockStyle.Fill
-            ofrm.Visible = True
             ' TopLevel must be False before the form is added to the panel. Clearing the panel
             ' first keeps a single embedded screen.
             ofrm.TopLevel = False
+            ofrm.Visible = True
             FrmMDI.PnlIcerik.Controls.Clear()
             FrmMDI.PnlIcerik.Controls.Add(ofrm)
             FrmMDI.GosterGizle(False, False)
@@ -107,8 +107,8 @@ Public Class FrmCalmaListesi
             TempGlobalMuzik.ListelAyarlar_.CalmaZamani = ""
             Dim ofrm As New FrmNewDersSaatleri
             ofrm.Dock = DockStyle.Fill
-            ofrm.Visible = True
             ofrm.TopLevel = False
+            ofrm.Visible = True
             FrmMDI.PnlIcerik.Controls.Clear()
             FrmMDI.PnlIcerik.Controls.Add(ofrm)
             FrmMDI.GosterGizle(False, False)
@@ -125,8 +125,8 @@ Public Class FrmCalmaListesi
             globalMuzik = New ClsCalmaListesi("Program_" & Aktif_Liste)
             Dim ofrm2 As New FrmDersSaatleri
             ofrm2.Dock = DockStyle.Fill
-            ofrm2.Visible = True
             ofrm2.TopLevel = False
+            ofrm2.Visible = True
             FrmMDI.PnlIcerik.Controls.Clear()
             FrmMDI.PnlIcerik.Controls.Add(ofrm2)
             FrmMDI.GosterGizle(False, False)

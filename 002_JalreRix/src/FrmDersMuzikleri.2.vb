@@ -562,10 +562,10 @@ Partial Public Class FrmDersMuzikleri
         Dim MuzikAyarlariXD As New FrmAnonsYayinlari
         With MuzikAyarlariXD
             .Dock = DockStyle.Fill
-            .Visible = True
             ' A Form must have TopLevel set to False before it can be added to another control's
             ' Controls collection. Adding a top-level form throws.
             .TopLevel = False
+            .Visible = True
         End With
         ' Clearing first leaves the new screen as the panel's only child. If this form is hosted
         ' in the panel, it is taken out as well.
@@ -585,8 +585,8 @@ Partial Public Class FrmDersMuzikleri
         Dim Ayarlarxd As New FrmProgramAyarlari
         With Ayarlarxd
             .Dock = DockStyle.Fill
-            .Visible = True
             .TopLevel = False
+            .Visible = True
         End With
         FrmMDI.PnlIcerik.Controls.Clear()
         FrmMDI.PnlIcerik.Controls.Add(Ayarlarxd)

@@ -389,11 +389,11 @@ Partial Public Class FrmDersSaatleri
         ' Fill docking makes the embedded form follow the panel's size when the main window is
         ' resized.
         FrmDersZilleri.Dock = DockStyle.Fill
-        FrmDersZilleri.Visible = True
         ' A form can only be placed inside another control's Controls collection once TopLevel is
         ' False. Controls.Add throws an ArgumentException for a top-level form, so this line must
         ' stay before the Add.
         FrmDersZilleri.TopLevel = False
+        FrmDersZilleri.Visible = True
         ' Clear only detaches whatever the panel held before. It neither closes nor disposes those
         ' controls.
         FrmMDI.PnlIcerik.Controls.Clear()

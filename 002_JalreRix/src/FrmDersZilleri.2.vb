@@ -812,8 +812,8 @@ Partial Public Class FrmDersZilleri
     ''' </summary>
     Private Sub EkranaGec(ByVal frm As Form)
         frm.Dock = DockStyle.Fill
-        frm.Visible = True
         frm.TopLevel = False
+        frm.Visible = True
         FrmMDI.PnlIcerik.Controls.Clear()
         FrmMDI.PnlIcerik.Controls.Add(frm)
     End Sub

@@ -254,8 +254,8 @@ Public Class FrmMDI
     Public Sub AktifListeyiGoster()
         Dim aktifListe As New FrmAktifListe
         aktifListe.Dock = DockStyle.Fill
-        aktifListe.Visible = True
         aktifListe.TopLevel = False
+        aktifListe.Visible = True
 
         PnlIcerik.Controls.Clear()
         PnlIcerik.Controls.Add(aktifListe)
@@ -265,8 +265,8 @@ Public Class FrmMDI
     Public Sub Ziller()
         Dim Programlar As New FrmCalmaListesi
         Programlar.Dock = DockStyle.Fill
-        Programlar.Visible = True
         Programlar.TopLevel = False
+        Programlar.Visible = True
 
         PnlIcerik.Controls.Clear()
         PnlIcerik.Controls.Add(Programlar)
@@ -275,8 +275,8 @@ Public Class FrmMDI
     Public Sub Hakkinda()
         Dim OkulInfo As New JalreRix.frmHakkinda
         OkulInfo.Dock = DockStyle.Fill
-        OkulInfo.Visible = True
         OkulInfo.TopLevel = False
+        OkulInfo.Visible = True
         PnlIcerik.Controls.Clear()
         PnlIcerik.Controls.Add(OkulInfo)
     End Sub
@@ -510,8 +510,8 @@ Public Class FrmMDI
                 ' Without this cancel, closing the main form would end the program and stop the
                 ' scheduled bells.
                 e.Cancel = True
-                Me.Hide()
                 Me.ShowInTaskbar = False
+                Me.Hide()
             End If
         End If
     End Sub
@@ -543,8 +543,8 @@ Public Class FrmMDI
     End Sub
 
     Private Sub GizleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GizleToolStripMenuItem.Click
-        Me.Hide()
         ShowInTaskbar = False
+        Me.Hide()
     End Sub
 
 #End Region

@@ -890,8 +890,8 @@ Partial Public Class FrmNewAnonsYayinlari
     Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
         Dim frm As New FrmNewDersZilleri
         frm.Dock = DockStyle.Fill
-        frm.Visible = True
         frm.TopLevel = False
+        frm.Visible = True
         FrmMDI.PnlIcerik.Controls.Clear()
         FrmMDI.PnlIcerik.Controls.Add(frm)
     End Sub
@@ -902,8 +902,8 @@ Partial Public Class FrmNewAnonsYayinlari
     Private Sub Button146_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button146.Click
         Dim frm As New FrmNewDersMuzikleri
         frm.Dock = DockStyle.Fill
-        frm.Visible = True
         frm.TopLevel = False
+        frm.Visible = True
         FrmMDI.PnlIcerik.Controls.Clear()
         FrmMDI.PnlIcerik.Controls.Add(frm)
     End Sub

@@ -593,8 +593,8 @@ Partial Public Class FrmNewDersMuzikleri
     Private Sub Button48_Click(sender As Object, e As EventArgs) Handles Button48.Click
         Dim FrmAnons As New FrmNewAnonsYayinlari
         FrmAnons.Dock = DockStyle.Fill
-        FrmAnons.Visible = True
         FrmAnons.TopLevel = False
+        FrmAnons.Visible = True
         My.Forms.FrmMDI.PnlIcerik.Controls.Clear()
         My.Forms.FrmMDI.PnlIcerik.Controls.Add(FrmAnons)
     End Sub
@@ -616,8 +616,8 @@ Partial Public Class FrmNewDersMuzikleri
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim FrmAyar As New FrmProgramAyarlari
         FrmAyar.Dock = DockStyle.Fill
-        FrmAyar.Visible = True
         FrmAyar.TopLevel = False
+        FrmAyar.Visible = True
         My.Forms.FrmMDI.PnlIcerik.Controls.Clear()
         My.Forms.FrmMDI.PnlIcerik.Controls.Add(FrmAyar)
     End Sub

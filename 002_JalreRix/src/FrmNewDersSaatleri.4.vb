@@ -216,10 +216,10 @@ Partial Public Class FrmNewDersSaatleri
     Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
         Dim Deliver As New FrmNewDersZilleri
         Deliver.Dock = DockStyle.Fill
-        Deliver.Visible = True
         ' A form must have TopLevel set to False before it can be placed inside another control.
         ' Controls.Add throws for a top-level form.
         Deliver.TopLevel = False
+        Deliver.Visible = True
         ' Clearing first makes the new screen the panel's only content instead of stacking it on
         ' top of the current one.
         FrmMDI.PnlIcerik.Controls.Clear()

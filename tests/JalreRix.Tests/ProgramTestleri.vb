@@ -179,15 +179,9 @@ Public Class ProgramTestleri
         Directory.Delete(kaynak, True)
     End Sub
 
-    ''' <summary>
-    ''' The screen hosted in the main window's panel. The program sets Visible before TopLevel =
-    ''' False, and Mono's Form hides itself again on that TopLevel change; it is shown here as
-    ''' Windows shows it, so that its buttons can be clicked.
-    ''' </summary>
+    ''' <summary>The screen hosted in the main window's panel, as the program shows it.</summary>
     Private Function Ekran(Of T As Form)() As T
-        Dim f = Assert.IsType(Of T)(Ana.PnlIcerik.Controls(0))
-        f.Visible = True
-        Return f
+        Return Assert.IsType(Of T)(Ana.PnlIcerik.Controls(0))
     End Function
 
     Private Function Deger(ByVal bolum As String, ByVal anahtar As String) As String

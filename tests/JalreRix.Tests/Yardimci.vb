@@ -34,13 +34,11 @@ Public Module Yardimci
         Yukle()
     End Sub
 
-    ''' <summary>Shows the main window, or raises its Load again: the program's start, run on the one default instance.</summary>
+    ''' <summary>Shows the main window, and raises its Load again once it has been loaded: the program's start, run on the one default instance.</summary>
     Public Sub Yukle()
-        If Ana.Visible Then
-            GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ana, {EventArgs.Empty})
-        Else
-            Ana.Show()
-        End If
+        Dim yuklendi = Ana.IsHandleCreated
+        Ana.Show()
+        If yuklendi Then GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ana, {EventArgs.Empty})
         Pompala(50)
     End Sub
 
