@@ -185,11 +185,11 @@ Partial Public Class FrmAnonsYayinlari
         ' A Form must have TopLevel set to False before it can be added to another control's
         ' Controls; adding a top-level form there throws. Dock Fill then sizes it to the panel.
         frm.TopLevel = False
-        frm.Visible = True
         ' Clear removes whatever screen the panel holds, without disposing it, so only the new
         ' form remains in the panel.
         FrmMDI.PnlIcerik.Controls.Clear()
         FrmMDI.PnlIcerik.Controls.Add(frm)
+        frm.Visible = True
     End Sub
 
     ''' <summary>
@@ -199,9 +199,9 @@ Partial Public Class FrmAnonsYayinlari
         Dim frm As New FrmDersMuzikleri
         frm.Dock = DockStyle.Fill
         frm.TopLevel = False
-        frm.Visible = True
         FrmMDI.PnlIcerik.Controls.Clear()
         FrmMDI.PnlIcerik.Controls.Add(frm)
+        frm.Visible = True
     End Sub
 
     ''' <summary>

@@ -94,9 +94,9 @@ Public Class FrmCalmaListesi
             ' TopLevel must be False before the form is added to the panel. Clearing the panel
             ' first keeps a single embedded screen.
             ofrm.TopLevel = False
-            ofrm.Visible = True
             FrmMDI.PnlIcerik.Controls.Clear()
             FrmMDI.PnlIcerik.Controls.Add(ofrm)
+            ofrm.Visible = True
             FrmMDI.GosterGizle(False, False)
         ElseIf Not RetValue2 Then
             TempGlobalMuzik = New ClsCalmaListesi("Program_" & ListeIndex)
@@ -108,9 +108,9 @@ Public Class FrmCalmaListesi
             Dim ofrm As New FrmNewDersSaatleri
             ofrm.Dock = DockStyle.Fill
             ofrm.TopLevel = False
-            ofrm.Visible = True
             FrmMDI.PnlIcerik.Controls.Clear()
             FrmMDI.PnlIcerik.Controls.Add(ofrm)
+            ofrm.Visible = True
             FrmMDI.GosterGizle(False, False)
         End If
         FrmProgramAyarlari.CagiranTipi = "Wizard"
@@ -126,9 +126,9 @@ Public Class FrmCalmaListesi
             Dim ofrm2 As New FrmDersSaatleri
             ofrm2.Dock = DockStyle.Fill
             ofrm2.TopLevel = False
-            ofrm2.Visible = True
             FrmMDI.PnlIcerik.Controls.Clear()
             FrmMDI.PnlIcerik.Controls.Add(ofrm2)
+            ofrm2.Visible = True
             FrmMDI.GosterGizle(False, False)
         End If
         ListeKontrol(lstListe)

@@ -565,12 +565,12 @@ Partial Public Class FrmDersMuzikleri
             ' A Form must have TopLevel set to False before it can be added to another control's
             ' Controls collection. Adding a top-level form throws.
             .TopLevel = False
+            ' Clearing first leaves the new screen as the panel's only child. If this form is hosted
+            ' in the panel, it is taken out as well.
+            FrmMDI.PnlIcerik.Controls.Clear()
+            FrmMDI.PnlIcerik.Controls.Add(MuzikAyarlariXD)
             .Visible = True
         End With
-        ' Clearing first leaves the new screen as the panel's only child. If this form is hosted
-        ' in the panel, it is taken out as well.
-        FrmMDI.PnlIcerik.Controls.Clear()
-        FrmMDI.PnlIcerik.Controls.Add(MuzikAyarlariXD)
     End Sub
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         PnlSabahDersMuzik.Visible = True
@@ -586,9 +586,9 @@ Partial Public Class FrmDersMuzikleri
         With Ayarlarxd
             .Dock = DockStyle.Fill
             .TopLevel = False
+            FrmMDI.PnlIcerik.Controls.Clear()
+            FrmMDI.PnlIcerik.Controls.Add(Ayarlarxd)
             .Visible = True
         End With
-        FrmMDI.PnlIcerik.Controls.Clear()
-        FrmMDI.PnlIcerik.Controls.Add(Ayarlarxd)
     End Sub
 End Class

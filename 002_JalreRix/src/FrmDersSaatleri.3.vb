@@ -118,9 +118,10 @@ Partial Public Class FrmDersSaatleri
     ''' </summary>
     Private Sub SaatGuncelleSabahci(ByVal TxtMaske As MaskedTextBox, ByVal Ders As String, ByVal SaatTipi As String)
         Try
-            ' Only a full five-character HH:MM text is parsed. Any other length is stored as an
-            ' empty string, which clears that slot.
-            If TxtMaske.Text.Length = 5 Then
+            ' Only a full five-character HH:MM text is parsed. Any other text, such as the one Mono
+            ' reports with prompt characters while a key is typed, is stored as an empty string,
+            ' which clears that slot.
+            If TxtMaske.Text.Length = 5 AndAlso Not TxtMaske.Text.Contains(TxtMaske.PromptChar) Then
                 Dim Saat, Dakika As Integer
                 ' Assumes the hour is at positions 0-1 and the minutes at 3-4, with the separator
                 ' at 2. A non-numeric part makes Convert throw, which is handled by the Catch
@@ -280,7 +281,7 @@ Partial Public Class FrmDersSaatleri
     ''' </summary>
     Private Sub SaatGuncelleOglenci(ByVal TxtMaske As MaskedTextBox, ByVal Ders As String, ByVal SaatTipi As String)
         Try
-            If TxtMaske.Text.Length = 5 Then
+            If TxtMaske.Text.Length = 5 AndAlso Not TxtMaske.Text.Contains(TxtMaske.PromptChar) Then
                 Dim Saat, Dakika As Integer
                 Saat = Convert.ToInt16(TxtMaske.Text.Substring(0, 2))
                 Dakika = Convert.ToInt16(TxtMaske.Text.Substring(3, 2))

@@ -393,11 +393,11 @@ Partial Public Class FrmDersSaatleri
         ' False. Controls.Add throws an ArgumentException for a top-level form, so this line must
         ' stay before the Add.
         FrmDersZilleri.TopLevel = False
-        FrmDersZilleri.Visible = True
         ' Clear only detaches whatever the panel held before. It neither closes nor disposes those
         ' controls.
         FrmMDI.PnlIcerik.Controls.Clear()
         FrmMDI.PnlIcerik.Controls.Add(FrmDersZilleri)
+        FrmDersZilleri.Visible = True
 
     End Sub
 

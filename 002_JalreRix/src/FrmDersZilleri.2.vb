@@ -813,9 +813,9 @@ Partial Public Class FrmDersZilleri
     Private Sub EkranaGec(ByVal frm As Form)
         frm.Dock = DockStyle.Fill
         frm.TopLevel = False
-        frm.Visible = True
         FrmMDI.PnlIcerik.Controls.Clear()
         FrmMDI.PnlIcerik.Controls.Add(frm)
+        frm.Visible = True
     End Sub
 
     ''' <summary>

@@ -255,10 +255,10 @@ Public Class FrmMDI
         Dim aktifListe As New FrmAktifListe
         aktifListe.Dock = DockStyle.Fill
         aktifListe.TopLevel = False
-        aktifListe.Visible = True
 
         PnlIcerik.Controls.Clear()
         PnlIcerik.Controls.Add(aktifListe)
+        aktifListe.Visible = True
         BtnAyarlar.Text = "Ayarlar"
     End Sub
 
@@ -266,19 +266,19 @@ Public Class FrmMDI
         Dim Programlar As New FrmCalmaListesi
         Programlar.Dock = DockStyle.Fill
         Programlar.TopLevel = False
-        Programlar.Visible = True
 
         PnlIcerik.Controls.Clear()
         PnlIcerik.Controls.Add(Programlar)
+        Programlar.Visible = True
     End Sub
 
     Public Sub Hakkinda()
         Dim OkulInfo As New JalreRix.frmHakkinda
         OkulInfo.Dock = DockStyle.Fill
         OkulInfo.TopLevel = False
-        OkulInfo.Visible = True
         PnlIcerik.Controls.Clear()
         PnlIcerik.Controls.Add(OkulInfo)
+        OkulInfo.Visible = True
     End Sub
 
 

@@ -891,9 +891,9 @@ Partial Public Class FrmNewAnonsYayinlari
         Dim frm As New FrmNewDersZilleri
         frm.Dock = DockStyle.Fill
         frm.TopLevel = False
-        frm.Visible = True
         FrmMDI.PnlIcerik.Controls.Clear()
         FrmMDI.PnlIcerik.Controls.Add(frm)
+        frm.Visible = True
     End Sub
 
     ''' <summary>
@@ -903,9 +903,9 @@ Partial Public Class FrmNewAnonsYayinlari
         Dim frm As New FrmNewDersMuzikleri
         frm.Dock = DockStyle.Fill
         frm.TopLevel = False
-        frm.Visible = True
         FrmMDI.PnlIcerik.Controls.Clear()
         FrmMDI.PnlIcerik.Controls.Add(frm)
+        frm.Visible = True
     End Sub
 
     ''' <summary>

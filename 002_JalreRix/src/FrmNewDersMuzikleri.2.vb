@@ -594,9 +594,9 @@ Partial Public Class FrmNewDersMuzikleri
         Dim FrmAnons As New FrmNewAnonsYayinlari
         FrmAnons.Dock = DockStyle.Fill
         FrmAnons.TopLevel = False
-        FrmAnons.Visible = True
         My.Forms.FrmMDI.PnlIcerik.Controls.Clear()
         My.Forms.FrmMDI.PnlIcerik.Controls.Add(FrmAnons)
+        FrmAnons.Visible = True
     End Sub
 
     ''' <summary>
@@ -617,9 +617,9 @@ Partial Public Class FrmNewDersMuzikleri
         Dim FrmAyar As New FrmProgramAyarlari
         FrmAyar.Dock = DockStyle.Fill
         FrmAyar.TopLevel = False
-        FrmAyar.Visible = True
         My.Forms.FrmMDI.PnlIcerik.Controls.Clear()
         My.Forms.FrmMDI.PnlIcerik.Controls.Add(FrmAyar)
+        FrmAyar.Visible = True
     End Sub
 
     ''' <summary>

@@ -251,16 +251,16 @@ Partial Public Class FrmNewDersSaatleri
     ''' <summary>
     ''' Reads one "HH:MM" box, turns hour 24 into 00 and minute 60 into the next full hour, then
     ''' stores the text in the morning shift through SaatKontrolSabahci. Only a five-character text
-    ''' is parsed. Any other length clears the stored time.
+    ''' with no prompt characters is parsed. Any other text clears the stored time.
     ''' </summary>
     Private Sub SaatGuncelleSabahci(ByVal TxtMaske As MaskedTextBox, ByVal Ders As String, ByVal SaatTipi As String)
         Try
             Dim Saat As Int32
             Dim Dakik As Int32
-            If TxtMaske.Text.Length = 5 Then
+            If TxtMaske.Text.Length = 5 AndAlso Not TxtMaske.Text.Contains(TxtMaske.PromptChar) Then
                 ' The hour is the first two characters and the minute is the two after the colon
-                ' at index 3. A part that is not a number, such as the mask prompt "__", makes
-                ' Convert.ToInt16 throw and lands in the Catch.
+                ' at index 3. A part that is not a number makes Convert.ToInt16 throw and lands
+                ' in the Catch.
                 Saat = Convert.ToInt16(TxtMaske.Text.Substring(0, 2))
                 Dakik = Convert.ToInt16(TxtMaske.Text.Substring(3, 2))
                 ' Resetting the box here does not leave the method. The checks below still work on

@@ -128,8 +128,8 @@ Partial Public Class FrmNewDersSaatleri
     Private Sub SaatGuncelleOglenci(ByVal TxtMaske As MaskedTextBox, ByVal Ders As String, ByVal SaatTipi As String)
         Try
             ' Only a text of exactly five characters, read as HH:MM with the separator at index 2,
-            ' is parsed. Any other length takes the Else branch.
-            If TxtMaske.Text.Length = 5 Then
+            ' and with no prompt characters, is parsed. Any other text takes the Else branch.
+            If TxtMaske.Text.Length = 5 AndAlso Not TxtMaske.Text.Contains(TxtMaske.PromptChar) Then
                 Dim saatler, dakikalar As Integer
                 ' Hours come from characters 0 and 1, and minutes from characters 3 and 4. A
                 ' non-numeric pair makes Convert.ToInt16 throw, which lands in the Catch below.

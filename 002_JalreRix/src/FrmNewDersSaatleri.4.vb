@@ -219,11 +219,11 @@ Partial Public Class FrmNewDersSaatleri
         ' A form must have TopLevel set to False before it can be placed inside another control.
         ' Controls.Add throws for a top-level form.
         Deliver.TopLevel = False
-        Deliver.Visible = True
         ' Clearing first makes the new screen the panel's only content instead of stacking it on
         ' top of the current one.
         FrmMDI.PnlIcerik.Controls.Clear()
         FrmMDI.PnlIcerik.Controls.Add(Deliver)
+        Deliver.Visible = True
     End Sub
 
     ''' <summary>

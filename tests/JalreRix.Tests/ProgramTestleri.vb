@@ -124,7 +124,7 @@ Public Class ProgramTestleri
     End Sub
 
     <Fact>
-    Public Sub SaatKutulari_24Ve60YuvarlanirEksikGirisBosaltilir()
+    Public Sub SaatKutulari_24Ve60YuvarlanirTusTusYazilir()
         Baslat(BugunkuProgram())
         Dim saat = ProgramiDuzenle()
         saat.txtS011.Text = "24:15"
@@ -133,10 +133,15 @@ Public Class ProgramTestleri
         saat.MaskedTextBox72.Text = "09:60"
         Assert.Equal("10:00", saat.MaskedTextBox72.Text)
         Assert.Equal("10:00", Deger("Program_0", "Oglenci_Ders_1_Ogrenci_Zili_Giris_Saat"))
-        ' A time out of range, or one that cannot be read, sends the box back to its empty mask.
+        ' Typed key by key, the box holds an unfinished time until its last digit. The keys reach
+        ' the hosted screen, not the button of the screen it replaced.
+        Assert.True(saat.ContainsFocus)
+        Tusla(saat.txtS021, "083")
+        Assert.Equal("", Deger("Program_0", "Sabahci_Ders_2_Ogrenci_Zili_Giris_Saat"))
+        Tusla(saat.txtS021, "0")
+        Assert.Equal("08:30", Deger("Program_0", "Sabahci_Ders_2_Ogrenci_Zili_Giris_Saat"))
+        ' A time out of range sends the box back to its empty mask.
         saat.txtS011.Text = "25:00"
-        Assert.Equal("  :", saat.txtS011.Text)
-        saat.txtS011.Text = "08:3"
         Assert.Equal("  :", saat.txtS011.Text)
     End Sub
 
@@ -183,6 +188,14 @@ Public Class ProgramTestleri
     Private Function Ekran(Of T As Form)() As T
         Return Assert.IsType(Of T)(Ana.PnlIcerik.Controls(0))
     End Function
+
+    ''' <summary>Types the text into the box one character at a time, as the keyboard does.</summary>
+    Private Sub Tusla(ByVal kutu As Control, ByVal metin As String)
+        Dim islem = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each c In metin
+            islem.Invoke(kutu, {Message.Create(kutu.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
 
     Private Function Deger(ByVal bolum As String, ByVal anahtar As String) As String
         Return CStr(mdlGlobal.iniOkuMuzik(bolum, anahtar))
