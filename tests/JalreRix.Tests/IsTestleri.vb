@@ -111,15 +111,21 @@ Public Class IsTestleri
     Public Sub Tepsi_KapatGizlerGosterGetirirCikisSorar()
         Baslat("[Genel_Ayarlar]" & vbLf)
         Ana.Close()
-        Assert.False(Ana.Visible)
+        Assert.False(Ekranda(Ana))
         Ana.GösterToolStripMenuItem.PerformClick()
-        Assert.True(Ana.Visible)
+        Assert.True(Ekranda(Ana))
         Ana.GizleToolStripMenuItem.PerformClick()
-        Assert.False(Ana.Visible)
+        Assert.False(Ekranda(Ana))
         Dim soru = Diyalog(Sub() Ana.ÇıkışToolStripMenuItem.PerformClick(), "No")
         Assert.Contains("Programı Sonlandırmak İstiyormusunuz ?", soru)
         Assert.False(Ana.IsDisposed)
     End Sub
+
+    ''' <summary>Whether the window is mapped on the display, as Mono's window layer records it.</summary>
+    Private Function Ekranda(ByVal f As Form) As Boolean
+        Dim katman = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
+        Return CBool(katman.GetMethod("IsVisible", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, {f.Handle}))
+    End Function
 
     <Fact>
     Public Sub OynaticiKontrolleri_SesVeKonum()
