@@ -144,8 +144,10 @@ Partial Public Class FrmNewDersSaatleri
     ''' Writes a time string into the morning-shift slot chosen by lesson name ("Ders_1" to
     ''' "Ders_15") and bell type ("Giris", "Cikis" or "Ogretmen"). Any other name matches no branch,
     ''' and nothing is written, without an error. Only Sabahci_ is changed here, never Oglenci_.
+    ''' A call before KontroleBasla is set changes nothing.
     ''' </summary>
     Private Sub SaatKontrolSabahci(ByVal TxtMaske As String, ByVal Ders As String, ByVal SaatTipi As String)
+        If Not KontroleBasla Then Exit Sub
         If SaatTipi = "Giris" Then
             Select Case Ders
                 Case "Ders_1"

@@ -9,9 +9,11 @@ Partial Public Class FrmNewDersSaatleri
     ''' This writes one time string into the afternoon (Oglenci_) schedule slot picked by lesson
     ''' name and time type. Only Ders_1 to Ders_15 and the types "Giris", "Cikis" and "Ogretmen"
     ''' have a case. Any other combination matches nothing and leaves the schedule as it was, so the
-    ''' strings the handlers pass must match these cases exactly.
+    ''' strings the handlers pass must match these cases exactly. A call before KontroleBasla is set
+    ''' changes nothing.
     ''' </summary>
     Private Sub SaatKontrolOglenci(ByVal TxtMaske As String, ByVal Ders As String, ByVal SaatTipi As String)
+        If Not KontroleBasla Then Exit Sub
         ' SaatTipi picks which of the three times per lesson gets written. The three Select blocks
         ' are the same apart from the field they set.
         If SaatTipi = "Giris" Then
@@ -186,7 +188,9 @@ Partial Public Class FrmNewDersSaatleri
 
     Private Sub FrmDersSaatleri_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DersSaatleriniGetir()
-
+        ' Set only after DersSaatleriniGetir, so the boxes' setup and the loaded times are not
+        ' written back as user edits.
+        KontroleBasla = True
     End Sub
 
 #Region "Sabahçı Ders Saatleri"

@@ -51,7 +51,8 @@ Public Class ProgramTestleri
         Assert.Equal("Öğle", Deger("Program_1", "Etiket"))
         Assert.Equal("Gün", Deger("Program_1", "CalmaTipi"))
         Assert.Equal(bugun, Deger("Program_1", "CalmaZamani"))
-        Assert.IsType(Of FrmAktifListe)(Ana.PnlIcerik.Controls(0))
+        Assert.Equal("09:00", Deger("Program_1", "Sabahci_Ders_1_Ogrenci_Zili_Giris_Saat"))
+        Assert.Equal("09:00", Ekran(Of FrmAktifListe)().LvwCalmaPlani.Items(0).SubItems(1).Text)
         Assert.Equal("Uzman Zil - Aktif Program: Öğle", Ana.Text)
     End Sub
 
@@ -210,10 +211,15 @@ Public Class ProgramTestleri
         Return Ekran(Of FrmDersSaatleri)()
     End Function
 
-    ''' <summary>Yeni Program, then İleri through the wizard's screens to its last one.</summary>
+    ''' <summary>Yeni Program, a lesson time typed, then İleri through the wizard's screens to its last one.</summary>
     Private Function YeniProgramAyarlari() As FrmProgramAyarlari
         Ana.BtnAyarlar.PerformClick()
         Ekran(Of FrmCalmaListesi)().BtnYeniProgram.PerformClick()
+        Ekran(Of FrmNewDersSaatleri)().txtS011.Text = "09:00"
+        ' Geri from the bell screen brings the typed time back.
+        Ekran(Of FrmNewDersSaatleri)().Button49.PerformClick()
+        Ekran(Of FrmNewDersZilleri)().Button46.PerformClick()
+        Assert.Equal("09:00", Ekran(Of FrmNewDersSaatleri)().txtS011.Text)
         Ekran(Of FrmNewDersSaatleri)().Button49.PerformClick()
         ' Each screen shows its morning panel first; its İleri there opens the afternoon panel.
         Dim zil = Ekran(Of FrmNewDersZilleri)()
