@@ -348,10 +348,10 @@ Public Class ClsCalmaListesi
 
         Property CalismaTipi() As CalimaTipi
             Get
-                Dim Veri As String = iniOku("Liste_Calisma_Zamani_Baslangic", 0)
+                Dim Veri As String = iniOku("Liste_Calisma_Tipi", 0)
                 If Veri = "Sürekli" Then
                     Return CalimaTipi.Surekli
-                ElseIf Veri = 0 Then
+                ElseIf Veri = "Tarih" Then
                     Return CalimaTipi.Tarih
                 Else
                     Return CalimaTipi.Surekli
