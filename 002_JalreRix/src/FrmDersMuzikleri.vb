@@ -26,6 +26,7 @@ Partial Public Class FrmDersMuzikleri
         ' it holds at that point, including an empty or null value, is written to the slot and
         ' shown in the box.
         Dim muzikAdi As String = muzikListesi.SecilenListe
+        muzikListesi.Dispose()
         ' This is overwritten on every pick, even when no slot matches. It always holds the most
         ' recent choice, not the choice for any given lesson.
         TumuneUygulanacakMuzik = muzikAdi
