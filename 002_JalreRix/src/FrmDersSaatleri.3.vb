@@ -133,6 +133,8 @@ Partial Public Class FrmDersSaatleri
                 ' normalize them. Only larger values clear the box.
                 If Saat > 24 Or Dakika > 60 Then
                     TxtMaske.Text = "__:__"
+                    SaatKontrolSabahci("", Ders, SaatTipi)
+                    Exit Sub
                 End If
 
                 ' Wraps midnight written as 24 to 00 and keeps the minutes, so "24:15" becomes
@@ -143,7 +145,7 @@ Partial Public Class FrmDersSaatleri
 
                 ' Carries a full 60 minutes into the hour. "09:60" becomes "10:00".
                 If Dakika = 60 Then
-                    Saat = Saat + 1
+                    Saat = (Saat + 1) Mod 24
                     ' Pads single-digit hours so the text stays five characters. Hour 8 gives
                     ' "08:00".
                     If Saat >= 0 And Saat <= 9 Then
@@ -288,6 +290,8 @@ Partial Public Class FrmDersSaatleri
 
                 If Dakika > 60 Or Saat > 24 Then
                     TxtMaske.Text = "__:__"
+                    SaatKontrolOglenci("", Ders, SaatTipi)
+                    Exit Sub
                 End If
 
                 If Saat = 24 Then
@@ -296,7 +300,7 @@ Partial Public Class FrmDersSaatleri
                 End If
 
                 If Dakika = 60 Then
-                    Saat = Saat + 1
+                    Saat = (Saat + 1) Mod 24
                     ' Keeps the HH:MM width after carrying a minute overflow, so hour 7 is written
                     ' as "07:00".
                     If Saat >= 0 And Saat <= 9 Then
