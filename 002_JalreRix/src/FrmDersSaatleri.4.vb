@@ -393,9 +393,8 @@ Partial Public Class FrmDersSaatleri
         ' False. Controls.Add throws an ArgumentException for a top-level form, so this line must
         ' stay before the Add.
         FrmDersZilleri.TopLevel = False
-        ' Clear only detaches whatever the panel held before. It neither closes nor disposes those
-        ' controls.
-        FrmMDI.PnlIcerik.Controls.Clear()
+        ' This form is among the controls that the panel held before, so it is disposed too.
+        PanelTemizle(FrmMDI.PnlIcerik)
         FrmMDI.PnlIcerik.Controls.Add(FrmDersZilleri)
         FrmDersZilleri.Visible = True
 

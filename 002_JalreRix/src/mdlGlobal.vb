@@ -63,6 +63,18 @@ Public Module mdlGlobal
         End Try
 
     End Sub
+    ''' <summary>
+    ''' Empties the panel that hosts the screens. The screens it held are disposed once the current
+    ''' click has finished, since the caller may itself be one of them.
+    ''' </summary>
+    Public Sub PanelTemizle(ByVal panel As Control)
+        Dim eskiler(panel.Controls.Count - 1) As Control
+        panel.Controls.CopyTo(eskiler, 0)
+        panel.Controls.Clear()
+        For Each eski As Control In eskiler
+            panel.BeginInvoke(New MethodInvoker(AddressOf eski.Dispose))
+        Next
+    End Sub
     Public Sub HataKayit(ByVal Exception As Exception, ByVal HataYeri As String, Optional ByVal Goster As Boolean = True, Optional ByVal Mailat As Boolean = True)
         ' The log is always written; Goster only controls the message box.
         Log.LogYaz(Exception.Message & " Detay: " & Exception.StackTrace, HataYeri)
