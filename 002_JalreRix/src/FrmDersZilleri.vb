@@ -22,6 +22,7 @@ Partial Public Class FrmDersZilleri
         OflZil.InitialDirectory = Application.StartupPath + "\Müzikler\Müzikler"
         ' Everything except the cancel branch depends on the user confirming a file.
         If OflZil.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim Kopyalandi As Boolean = False
             Try
                 ' FileName from the dialog is a full path, so at least one separator is expected
                 ' here.
@@ -34,18 +35,21 @@ Partial Public Class FrmDersZilleri
                 ' if the copy fails.
                 TxtZil.Text = ZilAdi
                 ' The copy keeps the picked name, so a same-named file already in the music folder
-                ' is not replaced. The schedule then points at the file that was already there,
-                ' not the newly picked one.
-                File.Copy(OflZil.FileName, Application.StartupPath + "\Müzikler\Müzikler\" + ZilAdi)
+                ' is replaced by the newly picked one. A file picked from the music folder itself
+                ' is already in place and is not copied onto itself.
+                If Not String.Equals(Path.GetFullPath(OflZil.FileName), Path.GetFullPath(Application.StartupPath + "\Müzikler\Müzikler\" + ZilAdi), StringComparison.OrdinalIgnoreCase) Then
+                    File.Copy(OflZil.FileName, Application.StartupPath + "\Müzikler\Müzikler\" + ZilAdi, True)
+                End If
+                Kopyalandi = True
             Catch ex As IOException
 
             Finally
 
-                ' This block runs whether or not the copy succeeded, so the schedule is still
-                ' given the file name when File.Copy throws. That includes picking a file already
-                ' in the music folder, because File.Copy without overwrite raises IOException when
-                ' the target exists. Exceptions other than IOException also reach this block
-                ' before they propagate.
+                ' This block runs whether or not the copy succeeded, but the schedule is only
+                ' given the file name when the file is in the music folder: after a successful
+                ' copy, or when the picked file is already that folder's file. Exceptions other
+                ' than IOException also reach this block before they propagate, and record nothing.
+                If Kopyalandi Then
                 If OgrenimSekli = "Sabahci" Then
 
                     ' Only "Giris", "Cikis" and "Ogretmen" are handled. Another ZilTipi leaves
@@ -361,6 +365,7 @@ Partial Public Class FrmDersZilleri
                                 globalMuzik.Haftasonu_.Ders_15.Ogretmen.Zil = ZilAdi
                         End Select
                     End If
+                End If
                 End If
 
             End Try
