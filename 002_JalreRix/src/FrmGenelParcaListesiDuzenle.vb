@@ -39,7 +39,7 @@ Public Class FrmGenelParcaListesiDuzenle
         DuzenlenecekParcaListesi = ""
     End Sub
     Private Sub BtnEkle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEkle.Click
-        ' The 250 limit is checked only before the dialog opens.
+        ' The 250 limit is checked before the dialog opens and again while files are added.
         If Not LstMuzikList.Items.Count > 249 Then
             MuzikEkle(DuzenlenecekParcaListesi, LstMuzikList.Items.Count, LstMuzikList)
         Else : MsgBox("Parça Listesine Maximum 250 Tane Müzik Ekleyebilirsiniz", , "Müzik Sayısı Aşılamaz")
@@ -64,6 +64,7 @@ Public Class FrmGenelParcaListesiDuzenle
             Dim AcikOlanDosya As String = OflMuzikEkle.FileName
             Dim MuzikKonumu As String() = OflMuzikEkle.FileNames
             For Each MuzikDosyasi As String In MuzikKonumu
+                If LstBox.Items.Count > 249 Then Exit For
                 Konum = MuzikDosyasi.LastIndexOf("\")
                 MuzikAdi = MuzikDosyasi.Substring((Konum + 1), (MuzikDosyasi.Length - (Konum + 1)))
                 LstBox.Items.Add(MuzikDosyasi)
