@@ -28,7 +28,7 @@ Partial Public Class FrmNewAnonsYayinlari
         ' any folder, so the chosen file is copied into Anonslar below.
         OflZil.InitialDirectory = Application.StartupPath + "\Müzikler\Anonslar"
         If OflZil.ShowDialog = DialogResult.OK Then
- 
+            Dim Kopyalandi As Boolean = False
             Try
                 ' LastIndexOf gives the position of the final path separator, or -1 if there is none.
                 ' With -1 the Substring below takes the whole FileName as the name.
@@ -39,18 +39,22 @@ Partial Public Class FrmNewAnonsYayinlari
                 ' This is set before the copy, so the box shows the chosen name even when the copy
                 ' below throws.
                 TxtZil.Text = ZilAdi
-                ' With no overwrite argument, File.Copy throws an IOException when a file of that
-                ' name already exists in Anonslar. This includes picking the file that is already
-                ' there. That exception is caught and dropped, so the existing file stays and its
-                ' name is still used. Other exception types are not caught: the Finally block
-                ' still runs, and then the exception leaves this method.
-                File.Copy(OflZil.FileName, (Application.StartupPath + "\Müzikler\Anonslar\" + ZilAdi))
+                ' A same-named file already in Anonslar is replaced by the newly picked one. A file
+                ' picked from Anonslar itself is already in place and is not copied onto itself.
+                ' An IOException is caught and dropped. Other exceptions are not caught: the
+                ' Finally block still runs, and then the exception leaves this method.
+                If Not String.Equals(Path.GetFullPath(OflZil.FileName), Path.GetFullPath(Application.StartupPath + "\Müzikler\Anonslar\" + ZilAdi), StringComparison.OrdinalIgnoreCase) Then
+                    File.Copy(OflZil.FileName, (Application.StartupPath + "\Müzikler\Anonslar\" + ZilAdi), True)
+                End If
+                Kopyalandi = True
             Catch ex As IOException
             Finally
 
                 ' Finally runs on every path out of the Try, so the slot below is written from
-                ' ZilAdi whether or not the copy succeeded.
-                If OgrenimSekli = "Sabahci" Then
+                ' ZilAdi only when the file is in Anonslar.
+                If Not Kopyalandi Then
+                    ' The copy failed, so no slot is written.
+                ElseIf OgrenimSekli = "Sabahci" Then
 
                     ' Each lesson has three bell types: "Giris", "Cikis" and "Ogretmen". Any other
                     ' ZilTipi falls through without a write.
