@@ -594,7 +594,7 @@ Partial Public Class FrmNewDersMuzikleri
         Dim FrmAnons As New FrmNewAnonsYayinlari
         FrmAnons.Dock = DockStyle.Fill
         FrmAnons.TopLevel = False
-        My.Forms.FrmMDI.PnlIcerik.Controls.Clear()
+        PanelTemizle(My.Forms.FrmMDI.PnlIcerik)
         My.Forms.FrmMDI.PnlIcerik.Controls.Add(FrmAnons)
         FrmAnons.Visible = True
     End Sub
@@ -617,7 +617,7 @@ Partial Public Class FrmNewDersMuzikleri
         Dim FrmAyar As New FrmProgramAyarlari
         FrmAyar.Dock = DockStyle.Fill
         FrmAyar.TopLevel = False
-        My.Forms.FrmMDI.PnlIcerik.Controls.Clear()
+        PanelTemizle(My.Forms.FrmMDI.PnlIcerik)
         My.Forms.FrmMDI.PnlIcerik.Controls.Add(FrmAyar)
         FrmAyar.Visible = True
     End Sub
