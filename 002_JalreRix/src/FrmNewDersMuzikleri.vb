@@ -21,6 +21,7 @@ Partial Public Class FrmNewDersMuzikleri
         ' The dialog result is not checked, so whatever SecilenListe holds after the picker closes
         ' is used, however it was closed.
         Dim Secim As String = ParcaListesiFormu.SecilenListe
+        ParcaListesiFormu.Dispose()
         ' Keeps the most recent pick at form level, apart from any one slot, for the apply to all
         ' part that starts here.
         TumuneUygulanacakMuzik = Secim
