@@ -265,10 +265,11 @@ Partial Public Class FrmNewDersSaatleri
                 ' in the Catch.
                 Saat = Convert.ToInt16(TxtMaske.Text.Substring(0, 2))
                 Dakik = Convert.ToInt16(TxtMaske.Text.Substring(3, 2))
-                ' Resetting the box here does not leave the method. The checks below still work on
-                ' the parsed Saat and Dakik, and the final box text is what gets stored.
+                ' The box is reset and the stored time cleared, and nothing more is done here.
                 If Saat > 24 Or Dakik > 60 Then
                     TxtMaske.Text = "__:__"
+                    SaatKontrolSabahci("", Ders, SaatTipi)
+                    Exit Sub
                 End If
                 ' Hour 24 is written as midnight with the same minutes, so "24:15" becomes
                 ' "00:15". Saat itself keeps the value 24 for the step below.
@@ -279,7 +280,7 @@ Partial Public Class FrmNewDersSaatleri
                 ' "14:00". Hours below 10 get a leading zero so the text stays five characters and
                 ' matches the mask.
                 If Dakik = 60 Then
-                    Saat = Saat + 1
+                    Saat = (Saat + 1) Mod 24
                     If Saat >= 0 And Saat <= 9 Then
                         TxtMaske.Text = "0" & Saat.ToString & ":" & "00"
                     Else
