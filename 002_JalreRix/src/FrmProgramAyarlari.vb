@@ -109,7 +109,13 @@ Public Class FrmProgramAyarlari
         Else
             If BtnEkleCikar.Text = "Çıkar" Then
                 If CmbGun.Visible = True Then
-                    CalmaZamani.Remove(CmbGun.Text)
+                    If CmbGun.SelectedIndex = 0 Then
+                        For Each Gun As String In New String() {"Pazartesi", "Salı", "Çarşamba", "Perşembe", "Cuma"}
+                            CalmaZamani.Remove(Gun)
+                        Next
+                    Else
+                        CalmaZamani.Remove(CmbGun.Text)
+                    End If
                 ElseIf DtPicTarih.Visible = True Then
                     CalmaZamani.Remove(DtPicTarih.Value.ToShortDateString)
                 End If
@@ -202,6 +208,8 @@ Public Class FrmProgramAyarlari
             Else
                 ' These strings come from ToShortDateString, so CDate reads them back under the
                 ' same current culture.
+                TrhBasla = CStr(CalmaZamani(0))
+                TrhBitis = CStr(CalmaZamani(1))
                 Dim TrhBas As Date = CDate(TrhBasla)
                 Dim TrhBit As Date = CDate(TrhBitis)
                 If TrhBas >= TrhBit Then
