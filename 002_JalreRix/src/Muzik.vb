@@ -107,6 +107,7 @@ Public Class Muzik
                     g.Stop()
                 End If
                 AktifDosya = ""
+                g.Dispose()
             End If
 
             MuzikUcur()

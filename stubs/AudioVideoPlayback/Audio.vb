@@ -7,6 +7,7 @@ Public Enum SeekPositionFlags
 End Enum
 
 Public Class Audio
+    Implements IDisposable
     Public Event Starting As EventHandler
     Public Event Ending As EventHandler
 
@@ -95,6 +96,11 @@ Public Class Audio
         Bitis.Stop()
         Baslangic = CurrentPosition
         Sayac.Reset()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        [Stop]()
+        Bitis.Dispose()
     End Sub
 
     Private Sub Bitis_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Bitis.Tick
