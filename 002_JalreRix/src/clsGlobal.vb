@@ -44,7 +44,7 @@ Public Class clsGlobal
 
                     End If
                 End If
-            Catch ex As HttpListenerException
+            Catch ex As WebException
                 Return False
             End Try
 
