@@ -37,7 +37,7 @@ Module mdlBaslangisAyarlari
         Try
             ' The "1" default applies when the value is missing under the key, so a fresh install
             ' shows the announcement screen at startup.
-            Dim deger As String = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Ornek Firma\Ornek Uygulama", "guncelleme bilgisi", "1"))
+            Dim deger As String = CStr(If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Ornek Firma\Ornek Uygulama", "guncelleme bilgisi", "1"), "1"))
             ' Any non-zero stored number counts as enabled.
             AcilistaDuyuruEkraniGoster = clsFix.ToInt(deger) <> 0
             Return True
