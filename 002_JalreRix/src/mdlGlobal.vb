@@ -104,18 +104,18 @@ Public Module mdlGlobal
         KalanZaman.Text = DoubleToTimeString(p.Uzunluk - p.Pozisyon_Double / 1E+07)
     End Sub
 
-    Private Sub AnaTrackBar_ValueChanged()
+    Private Sub AnaTrackBar_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
         ' Seek only while the user holds the slider; otherwise the timer's own Value updates would
         ' seek playback onto itself.
         If AnaTrackBasili Then
             Muzik.MuzikPozisonunuAyarla(AnaTrackBar.Value)
         End If
     End Sub
-    Private Sub AnaTrackBar_MouseDown()
+    Private Sub AnaTrackBar_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
         AnaTrackBasili = True
     End Sub
 
-    Private Sub AnaTrackBar_MouseUp()
+    Private Sub AnaTrackBar_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
         AnaTrackBasili = False
     End Sub
 
@@ -130,6 +130,11 @@ Public Module mdlGlobal
 
     Public Function MuzikCal(ByVal DosyaAdi As String, ByVal Pozisyon As Double, Optional ByRef MuzikCaliyor As Boolean = False) As Boolean
         Try
+            RemoveHandler Muzik.Posizyon, AddressOf TrackBarAyarla
+            RemoveHandler AnaTrackBar.ValueChanged, AddressOf AnaTrackBar_ValueChanged
+            RemoveHandler AnaTrackBar.MouseDown, AddressOf AnaTrackBar_MouseDown
+            RemoveHandler AnaTrackBar.MouseUp, AddressOf AnaTrackBar_MouseUp
+            RemoveHandler AnaSesTrackBar.ValueChanged, AddressOf AnaSesTrackBar_ValueChanged
             AddHandler Muzik.Posizyon, AddressOf TrackBarAyarla
             AddHandler AnaTrackBar.ValueChanged, AddressOf AnaTrackBar_ValueChanged
             AddHandler AnaTrackBar.MouseDown, AddressOf AnaTrackBar_MouseDown
@@ -151,7 +156,7 @@ Public Module mdlGlobal
         KalanZaman.Text = ""
     End Sub
 
-    Public Sub AnaSesTrackBar_ValueChanged()
+    Public Sub AnaSesTrackBar_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
         SesAyarlaAnaTrack(AnaSesTrackBar.Value)
     End Sub
 
