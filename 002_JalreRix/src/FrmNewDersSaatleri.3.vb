@@ -142,6 +142,8 @@ Partial Public Class FrmNewDersSaatleri
                 ' over by the two rewrites below.
                 If dakikalar > 60 Or saatler > 24 Then
                     TxtMaske.Text = "__:__"
+                    SaatKontrolOglenci("", Ders, SaatTipi)
+                    Exit Sub
                 End If
 
                 ' This wraps the hour only and keeps the typed minutes, so "24:15" becomes
@@ -154,7 +156,7 @@ Partial Public Class FrmNewDersSaatleri
                 ' A full 60 minutes carries into the hour, so "09:60" gives saatler 10 and the
                 ' text "10:00".
                 If dakikalar = 60 Then
-                    saatler += 1
+                    saatler = (saatler + 1) Mod 24
 
                     ' A one-digit hour gets a leading zero, so 7 becomes "07:00". This keeps the
                     ' text five characters long. Without the zero, the re-entered call would see
