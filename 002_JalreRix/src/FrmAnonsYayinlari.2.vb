@@ -11,12 +11,13 @@ Partial Public Class FrmAnonsYayinlari
     ''' records nothing and raises no error.
     ''' </summary>
     Private Sub ZilSec(ByVal TxtZil As TextBox, ByVal Ders As String, ByVal ZilTipi As String, ByVal OgrenimSekli As String)
-        ' The picker opens in the same folder the file is copied into. Picking a file that is
-        ' already there makes File.Copy target itself, which is caught below as an IOException.
+        ' The picker opens in the same folder the file is copied into. A file picked there is
+        ' not copied onto itself.
         OflZil.InitialDirectory = Application.StartupPath & "\Müzikler\Anonslar"
         ' Only an OK result reaches the copy and the recording. Any other result goes to the Else
         ' branch.
         If OflZil.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim Kopyalandi As Boolean = False
             Try
                 ' This is the position of the last path separator, so only the file name is kept. For
                 ' example, with "C:\Sounds\a.mp3" it gives 9, and the next line takes 15 - 10 = 5
@@ -29,17 +30,20 @@ Partial Public Class FrmAnonsYayinlari
                 ' The text box is filled before the copy, so it shows the chosen name even when
                 ' the copy fails.
                 TxtZil.Text = ZilAdi
-                ' This call does not overwrite. If a file with the same name is already in
-                ' Anonslar, it throws IOException, and the lesson below is pointed at the file
-                ' that is already there. A missing Anonslar folder also throws a subtype of
-                ' IOException. In both cases the error is swallowed and nothing is copied.
-                File.Copy(OflZil.FileName, Application.StartupPath & "\Müzikler\Anonslar\" & ZilAdi)
+                ' This call replaces a file with the same name in Anonslar. A failed copy, such as
+                ' a missing Anonslar folder, throws a subtype of IOException, which is swallowed.
+                If Not String.Equals(Path.GetFullPath(OflZil.FileName), Path.GetFullPath(Application.StartupPath & "\Müzikler\Anonslar\" & ZilAdi), StringComparison.OrdinalIgnoreCase) Then
+                    File.Copy(OflZil.FileName, Application.StartupPath & "\Müzikler\Anonslar\" & ZilAdi, True)
+                End If
+                Kopyalandi = True
             Catch ex As IOException
             Finally
-                ' This runs in Finally, so the name is recorded whether or not the copy worked.
-                ' For exceptions that are not IOException, the name is still recorded and then the
-                ' exception propagates to the caller.
-                If OgrenimSekli = "Sabahci" Then
+                ' This runs in Finally, but the name is recorded only when the file is in
+                ' Anonslar. Exceptions that are not IOException record nothing and propagate to
+                ' the caller.
+                If Not Kopyalandi Then
+                    ' The copy failed, so no slot is written.
+                ElseIf OgrenimSekli = "Sabahci" Then
                     If ZilTipi = "Giris" Then
                         With Ders
                             ' The lesson is matched only against the literal keys "Ders_1" to
