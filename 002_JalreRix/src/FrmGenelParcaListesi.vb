@@ -79,6 +79,7 @@ Public Class FrmGenelParcaListesi
             DuzenleFrm.Text = "Aktif Liste:" & SecilenListe
             CType(DuzenleFrm, FrmGenelParcaListesiDuzenle).DuzenlenecekParcaListesi = SecilenListe
             DuzenleFrm.ShowDialog()
+            DuzenleFrm.Dispose()
             SecilenListe = ""
         Else
             MessageBox.Show("Parça Listesi Seçimi Yapmadınız", "Liste Seçiniz")
