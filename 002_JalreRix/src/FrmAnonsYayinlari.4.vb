@@ -185,9 +185,9 @@ Partial Public Class FrmAnonsYayinlari
         ' A Form must have TopLevel set to False before it can be added to another control's
         ' Controls; adding a top-level form there throws. Dock Fill then sizes it to the panel.
         frm.TopLevel = False
-        ' Clear removes whatever screen the panel holds, without disposing it, so only the new
-        ' form remains in the panel.
-        FrmMDI.PnlIcerik.Controls.Clear()
+        ' PanelTemizle removes and disposes whatever screen the panel holds, so only the new form
+        ' remains in the panel.
+        PanelTemizle(FrmMDI.PnlIcerik)
         FrmMDI.PnlIcerik.Controls.Add(frm)
         frm.Visible = True
     End Sub
@@ -199,7 +199,7 @@ Partial Public Class FrmAnonsYayinlari
         Dim frm As New FrmDersMuzikleri
         frm.Dock = DockStyle.Fill
         frm.TopLevel = False
-        FrmMDI.PnlIcerik.Controls.Clear()
+        PanelTemizle(FrmMDI.PnlIcerik)
         FrmMDI.PnlIcerik.Controls.Add(frm)
         frm.Visible = True
     End Sub

@@ -94,7 +94,7 @@ Public Class FrmCalmaListesi
             ' TopLevel must be False before the form is added to the panel. Clearing the panel
             ' first keeps a single embedded screen.
             ofrm.TopLevel = False
-            FrmMDI.PnlIcerik.Controls.Clear()
+            PanelTemizle(FrmMDI.PnlIcerik)
             FrmMDI.PnlIcerik.Controls.Add(ofrm)
             ofrm.Visible = True
             FrmMDI.GosterGizle(False, False)
@@ -108,7 +108,7 @@ Public Class FrmCalmaListesi
             Dim ofrm As New FrmNewDersSaatleri
             ofrm.Dock = DockStyle.Fill
             ofrm.TopLevel = False
-            FrmMDI.PnlIcerik.Controls.Clear()
+            PanelTemizle(FrmMDI.PnlIcerik)
             FrmMDI.PnlIcerik.Controls.Add(ofrm)
             ofrm.Visible = True
             FrmMDI.GosterGizle(False, False)
@@ -126,7 +126,7 @@ Public Class FrmCalmaListesi
             Dim ofrm2 As New FrmDersSaatleri
             ofrm2.Dock = DockStyle.Fill
             ofrm2.TopLevel = False
-            FrmMDI.PnlIcerik.Controls.Clear()
+            PanelTemizle(FrmMDI.PnlIcerik)
             FrmMDI.PnlIcerik.Controls.Add(ofrm2)
             ofrm2.Visible = True
             FrmMDI.GosterGizle(False, False)

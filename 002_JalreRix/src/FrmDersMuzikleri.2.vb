@@ -567,7 +567,7 @@ Partial Public Class FrmDersMuzikleri
             .TopLevel = False
             ' Clearing first leaves the new screen as the panel's only child. If this form is hosted
             ' in the panel, it is taken out as well.
-            FrmMDI.PnlIcerik.Controls.Clear()
+            PanelTemizle(FrmMDI.PnlIcerik)
             FrmMDI.PnlIcerik.Controls.Add(MuzikAyarlariXD)
             .Visible = True
         End With
@@ -586,7 +586,7 @@ Partial Public Class FrmDersMuzikleri
         With Ayarlarxd
             .Dock = DockStyle.Fill
             .TopLevel = False
-            FrmMDI.PnlIcerik.Controls.Clear()
+            PanelTemizle(FrmMDI.PnlIcerik)
             FrmMDI.PnlIcerik.Controls.Add(Ayarlarxd)
             .Visible = True
         End With

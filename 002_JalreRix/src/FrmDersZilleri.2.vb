@@ -813,7 +813,7 @@ Partial Public Class FrmDersZilleri
     Private Sub EkranaGec(ByVal frm As Form)
         frm.Dock = DockStyle.Fill
         frm.TopLevel = False
-        FrmMDI.PnlIcerik.Controls.Clear()
+        PanelTemizle(FrmMDI.PnlIcerik)
         FrmMDI.PnlIcerik.Controls.Add(frm)
         frm.Visible = True
     End Sub

@@ -891,7 +891,7 @@ Partial Public Class FrmNewAnonsYayinlari
         Dim frm As New FrmNewDersZilleri
         frm.Dock = DockStyle.Fill
         frm.TopLevel = False
-        FrmMDI.PnlIcerik.Controls.Clear()
+        PanelTemizle(FrmMDI.PnlIcerik)
         FrmMDI.PnlIcerik.Controls.Add(frm)
         frm.Visible = True
     End Sub
@@ -903,7 +903,7 @@ Partial Public Class FrmNewAnonsYayinlari
         Dim frm As New FrmNewDersMuzikleri
         frm.Dock = DockStyle.Fill
         frm.TopLevel = False
-        FrmMDI.PnlIcerik.Controls.Clear()
+        PanelTemizle(FrmMDI.PnlIcerik)
         FrmMDI.PnlIcerik.Controls.Add(frm)
         frm.Visible = True
     End Sub

@@ -221,7 +221,7 @@ Partial Public Class FrmNewDersSaatleri
         Deliver.TopLevel = False
         ' Clearing first makes the new screen the panel's only content instead of stacking it on
         ' top of the current one.
-        FrmMDI.PnlIcerik.Controls.Clear()
+        PanelTemizle(FrmMDI.PnlIcerik)
         FrmMDI.PnlIcerik.Controls.Add(Deliver)
         Deliver.Visible = True
     End Sub
