@@ -75,8 +75,10 @@ Public Class ProgramTestleri
         saat.txtS011.Text = "08:30"
         Assert.Equal("08:30", Deger("Program_0", "Sabahci_Ders_1_Ogrenci_Zili_Giris_Saat"))
         saat.Button47.PerformClick()
-        ' Tümünü Sil empties the morning entry bells.
+        ' Tümünü Sil empties the morning entry bells. The screen it replaced is released.
         Dim zil = Ekran(Of FrmDersZilleri)()
+        Pompala(50)
+        Assert.True(saat.IsDisposed)
         zil.Button78.PerformClick()
         Assert.Equal("", Deger("Program_0", "Sabahci_Ders_9_Ogrenci_Zili_Giris"))
         zil.Button47.PerformClick()
@@ -141,9 +143,12 @@ Public Class ProgramTestleri
         Assert.Equal("", Deger("Program_0", "Sabahci_Ders_2_Ogrenci_Zili_Giris_Saat"))
         Tusla(saat.txtS021, "0")
         Assert.Equal("08:30", Deger("Program_0", "Sabahci_Ders_2_Ogrenci_Zili_Giris_Saat"))
-        ' A time out of range sends the box back to its empty mask.
+        ' A time out of range sends the box back to its empty mask and clears the stored time.
         saat.txtS011.Text = "25:00"
         Assert.Equal("  :", saat.txtS011.Text)
+        Assert.Equal("", Deger("Program_0", "Sabahci_Ders_1_Ogrenci_Zili_Giris_Saat"))
+        saat.txtS011.Text = "24:60"
+        Assert.Equal("01:00", Deger("Program_0", "Sabahci_Ders_1_Ogrenci_Zili_Giris_Saat"))
     End Sub
 
     <Fact>
@@ -155,6 +160,9 @@ Public Class ProgramTestleri
         Assert.Equal("Çalma Tipi Seçimi Yapmadanız", ayar.ErrBosBirakilamaz.GetError(ayar.CmbCalmaTipi))
         ayar.TxtEtiket.Text = "Sınav"
         ayar.CmbCalmaTipi.SelectedIndex = 0
+        ' Hafta İçi added, then taken out again, leaves no day.
+        ayar.BtnEkleCikar.PerformClick()
+        ayar.BtnEkleCikar.PerformClick()
         Assert.Contains("Çalma Zamanı Seçmeden Ayarları Kaydedemezsiniz", Diyalog(Sub() ayar.BtnKaydet.PerformClick()))
         ayar.CmbCalmaTipi.SelectedIndex = 2
         ayar.CalBaslangic.SetDate(Date.Today.AddDays(7))
@@ -165,6 +173,21 @@ Public Class ProgramTestleri
         Assert.Same(ayar, Ana.PnlIcerik.Controls(0))
     End Sub
 
+    <Fact>
+    Public Sub ProgramAyarlari_KayitliTarihAraligiYenidenKaydedilir()
+        Dim aralik = Date.Today.AddDays(-1).ToShortDateString & "-" & Date.Today.AddDays(1).ToShortDateString
+        Baslat(BugunkuProgram().Replace("CalmaTipi=Gün", "CalmaTipi=Tarih Aralığı").Replace("CalmaZamani=" & Date.Now.ToString("dddd"), "CalmaZamani=" & aralik))
+        ProgramiDuzenle().Button47.PerformClick()
+        Ekran(Of FrmDersZilleri)().Button47.PerformClick()
+        Ekran(Of FrmDersZilleri)().Button49.PerformClick()
+        Ekran(Of FrmAnonsYayinlari)().BtnIleri.PerformClick()
+        Ekran(Of FrmAnonsYayinlari)().Button47.PerformClick()
+        Ekran(Of FrmDersMuzikleri)().Button47.PerformClick()
+        Ekran(Of FrmDersMuzikleri)().Button4.PerformClick()
+        Assert.Null(Diyalog(Sub() Ekran(Of FrmProgramAyarlari)().BtnKaydet.PerformClick()))
+        Assert.Equal(aralik, Deger("Program_0", "CalmaZamani"))
+        Assert.IsType(Of FrmAktifListe)(Ana.PnlIcerik.Controls(0))
+    End Sub
 
     <Fact>
     Public Sub Seciciler_BaskaKlasordekiDosyayiKopyalarAdiniSaklar()
@@ -172,11 +195,16 @@ Public Class ProgramTestleri
         Dim kaynak = Path.Combine(Path.GetTempPath(), "JalreRixSecim")
         Wav(Path.Combine(kaynak, "giris.wav"), 0.1)
         Wav(Path.Combine(kaynak, "duyuru.wav"), 0.1)
+        Dim zilKlasoru = Path.Combine(Klasor, "Müzikler", "Müzikler", "giris.wav")
+        Wav(zilKlasoru, 0.2)
         ProgramiDuzenle().Button47.PerformClick()
         Dim zil = Ekran(Of FrmDersZilleri)()
-        DosyaSec(Sub() zil.Button1.PerformClick(), Path.Combine(kaynak, "giris.wav"))
+        ' The music folder's own file is used as it is; a same-named file from elsewhere replaces it.
+        DosyaSec(Sub() zil.Button1.PerformClick(), zilKlasoru)
         Assert.Equal("giris.wav", Deger("Program_0", "Sabahci_Ders_1_Ogrenci_Zili_Giris"))
-        Assert.True(File.Exists(Path.Combine(Klasor, "Müzikler", "Müzikler", "giris.wav")))
+        Assert.Equal(3244, New FileInfo(zilKlasoru).Length)
+        DosyaSec(Sub() zil.Button1.PerformClick(), Path.Combine(kaynak, "giris.wav"))
+        Assert.Equal(New FileInfo(Path.Combine(kaynak, "giris.wav")).Length, New FileInfo(zilKlasoru).Length)
         zil.Button47.PerformClick()
         zil.Button49.PerformClick()
         DosyaSec(Sub() Ekran(Of FrmAnonsYayinlari)().Button1.PerformClick(), Path.Combine(kaynak, "duyuru.wav"))
