@@ -559,8 +559,8 @@ Partial Public Class FrmDersMuzikleri
     ''' window.
     ''' </summary>
     Private Sub Button46_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button46.Click
-        Dim MuzikAyarlariXD As New FrmAnonsYayinlari
-        With MuzikAyarlariXD
+        Dim AnonsEkrani As New FrmAnonsYayinlari
+        With AnonsEkrani
             .Dock = DockStyle.Fill
             ' A Form must have TopLevel set to False before it can be added to another control's
             ' Controls collection. Adding a top-level form throws.
@@ -568,7 +568,7 @@ Partial Public Class FrmDersMuzikleri
             ' Clearing first leaves the new screen as the panel's only child. If this form is hosted
             ' in the panel, it is taken out as well.
             PanelTemizle(FrmMDI.PnlIcerik)
-            FrmMDI.PnlIcerik.Controls.Add(MuzikAyarlariXD)
+            FrmMDI.PnlIcerik.Controls.Add(AnonsEkrani)
             .Visible = True
         End With
     End Sub
@@ -582,12 +582,12 @@ Partial Public Class FrmDersMuzikleri
     ''' whatever the content panel held.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
-        Dim Ayarlarxd As New FrmProgramAyarlari
-        With Ayarlarxd
+        Dim AyarlarEkrani As New FrmProgramAyarlari
+        With AyarlarEkrani
             .Dock = DockStyle.Fill
             .TopLevel = False
             PanelTemizle(FrmMDI.PnlIcerik)
-            FrmMDI.PnlIcerik.Controls.Add(Ayarlarxd)
+            FrmMDI.PnlIcerik.Controls.Add(AyarlarEkrani)
             .Visible = True
         End With
     End Sub

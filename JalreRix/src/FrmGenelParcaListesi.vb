@@ -24,10 +24,10 @@ Public Class FrmGenelParcaListesi
             ' The new section number is Son_Parca + 1, and the counter only grows, so numbers are
             ' not reused. For example, Son_Parca 4 gives section "ParcaListesi5", named "Parça
             ' Listesi 5".
-            Dim parcaborder As Integer = iniOkuMuzik("Genel_Ayarlar", "Son_Parca", MedkaFixed.Fixed.IniValueType.Integer) + 1
-            iniYazMuzik("ParcaListesi" & parcaborder, "Sil", 0)
-            iniYazMuzik("ParcaListesi" & parcaborder, "ParcaListesiAdi", "Parça Listesi " & parcaborder)
-            iniYazMuzik("Genel_Ayarlar", "Son_Parca", parcaborder)
+            Dim YeniParcaNo As Integer = iniOkuMuzik("Genel_Ayarlar", "Son_Parca", MedkaFixed.Fixed.IniValueType.Integer) + 1
+            iniYazMuzik("ParcaListesi" & YeniParcaNo, "Sil", 0)
+            iniYazMuzik("ParcaListesi" & YeniParcaNo, "ParcaListesiAdi", "Parça Listesi " & YeniParcaNo)
+            iniYazMuzik("Genel_Ayarlar", "Son_Parca", YeniParcaNo)
             Call ParcaListeleriGetir()
         Else
             MsgBox("Maximum 100 Tane Parça Listesi Oluşturabilirsiniz", MsgBoxStyle.OkOnly, "Parça Sayısı Aşılamaz")

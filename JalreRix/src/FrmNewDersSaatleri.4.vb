@@ -214,16 +214,16 @@ Partial Public Class FrmNewDersSaatleri
     ''' Replaces the main panel's content with the bell settings screen.
     ''' </summary>
     Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
-        Dim Deliver As New FrmNewDersZilleri
-        Deliver.Dock = DockStyle.Fill
+        Dim ZilEkrani As New FrmNewDersZilleri
+        ZilEkrani.Dock = DockStyle.Fill
         ' A form must have TopLevel set to False before it can be placed inside another control.
         ' Controls.Add throws for a top-level form.
-        Deliver.TopLevel = False
+        ZilEkrani.TopLevel = False
         ' Clearing first makes the new screen the panel's only content instead of stacking it on
         ' top of the current one.
         PanelTemizle(FrmMDI.PnlIcerik)
-        FrmMDI.PnlIcerik.Controls.Add(Deliver)
-        Deliver.Visible = True
+        FrmMDI.PnlIcerik.Controls.Add(ZilEkrani)
+        ZilEkrani.Visible = True
     End Sub
 
     ''' <summary>

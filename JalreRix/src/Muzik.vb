@@ -16,7 +16,7 @@ Public Class Muzik
 
 #Region "Fields"
     Private ClsFix As New MedkaFixed.Fixed
-    Public g As Audio
+    Public Ses As Audio
     Private WithEvents Timer As New Timer
     Public Pozisyon_ As Pozisyon
     Public Event Posizyon(ByVal p As Pozisyon)
@@ -32,21 +32,21 @@ Public Class Muzik
     Private Sub Timer_Tick() Handles Timer.Tick
         ' Stored in 100-nanosecond units: 42 s becomes 420,000,000, which TrackBarAyarla divides
         ' back by 1E+07.
-        Pozisyon_.Pozisyon_Double = ClsFix.ToLong(g.CurrentPosition) * 10000000L
-        Pozisyon_.Pozisyon_String = DoubleToTimeString(g.CurrentPosition)
+        Pozisyon_.Pozisyon_Double = ClsFix.ToLong(Ses.CurrentPosition) * 10000000L
+        Pozisyon_.Pozisyon_String = DoubleToTimeString(Ses.CurrentPosition)
 
         ' Whole seconds, floored: 185.7 s gives 185.
-        Pozisyon_.Uzunluk = Math.Floor(g.Duration)
+        Pozisyon_.Uzunluk = Math.Floor(Ses.Duration)
         Pozisyon_.AktifDosya = AktifDosya
         RaiseEvent Posizyon(Pozisyon_)
 
-        If Not g.Playing Then
+        If Not Ses.Playing Then
             JalreRix.KalanZaman.Text = ""
         End If
     End Sub
 
     Public Sub MuzikBitti()
-        g.Stop()
+        Ses.Stop()
         Timer.Enabled = False
         Dim volumeValue As Integer = 0
         ' The same level goes into the low (left) and high (right) words; 0 mutes the wave output
@@ -58,10 +58,10 @@ Public Class Muzik
         ' The playing flag and button colours are reset before the next announcement is started.
         MdlAutoPlayList_.PlayAnonsYurut()
 
-        Pozisyon_.Pozisyon_Double = ClsFix.ToLong(g.CurrentPosition) * 10000000L
+        Pozisyon_.Pozisyon_Double = ClsFix.ToLong(Ses.CurrentPosition) * 10000000L
         Pozisyon_.Pozisyon_String = ""
 
-        Pozisyon_.Uzunluk = Math.Floor(g.Duration)
+        Pozisyon_.Uzunluk = Math.Floor(Ses.Duration)
         Pozisyon_.AktifDosya = AktifDosya
         RaiseEvent Posizyon(Pozisyon_)
         JalreRix.KalanZaman.Text = ""
@@ -102,23 +102,23 @@ Public Class Muzik
             Throw New Exception("Dosya Bulunamadı. Silinmiş Olabilir.")
         End If
         Try
-            If Not g Is Nothing Then
-                If g.Playing Then
-                    g.Stop()
+            If Not Ses Is Nothing Then
+                If Ses.Playing Then
+                    Ses.Stop()
                 End If
                 AktifDosya = ""
-                g.Dispose()
+                Ses.Dispose()
             End If
 
             MuzikUcur()
-            g = New Audio(DosyaAdi)
+            Ses = New Audio(DosyaAdi)
             ' Seconds to 100-nanosecond units: 30 becomes 300,000,000.
-            g.SeekCurrentPosition(Convert.ToDouble(Pozisyon) * 10000000, SeekPositionFlags.AbsolutePositioning)
+            Ses.SeekCurrentPosition(Convert.ToDouble(Pozisyon) * 10000000, SeekPositionFlags.AbsolutePositioning)
 
 
-            AddHandler g.Ending, AddressOf MuzikBitti
-            AddHandler g.Starting, AddressOf MuzikBasladi
-            g.Play()
+            AddHandler Ses.Ending, AddressOf MuzikBitti
+            AddHandler Ses.Starting, AddressOf MuzikBasladi
+            Ses.Play()
             MuzikCaliyor = True
             Dim DosyaBilgileri As New IO.FileInfo(DosyaAdi)
             AktifDosya = DosyaBilgileri.Name
@@ -129,19 +129,19 @@ Public Class Muzik
     End Sub
 
     Public Sub MuzikPozisonunuAyarla(ByVal Pozisyon As Double)
-        If g Is Nothing Then
+        If Ses Is Nothing Then
             Exit Sub
         End If
-        g.SeekCurrentPosition(Convert.ToDouble(Pozisyon) * 10000000, SeekPositionFlags.AbsolutePositioning)
+        Ses.SeekCurrentPosition(Convert.ToDouble(Pozisyon) * 10000000, SeekPositionFlags.AbsolutePositioning)
     End Sub
 
     Public Sub SesAyarla(ByVal Duzey As Integer)
-        If Not g Is Nothing Then
+        If Not Ses Is Nothing Then
             ' Duzey 0..100 maps to -5000..0 hundredths of a decibel, e.g. 60 gives -2000; 0 is
             ' pushed down to -10000, silence.
-            g.Volume = (((5000 - (Duzey * 50)) * -1))
-            If g.Volume = -5000 Then
-                g.Volume = -10000
+            Ses.Volume = (((5000 - (Duzey * 50)) * -1))
+            If Ses.Volume = -5000 Then
+                Ses.Volume = -10000
             End If
         End If
     End Sub
@@ -150,11 +150,11 @@ Public Class Muzik
         Try
 
             ' With no Audio yet, the NullReferenceException is swallowed and nothing changes.
-            g.Stop()
+            Ses.Stop()
             JalreRix.MuzikCaliyorMu = False
-            Pozisyon_.Pozisyon_Double = ClsFix.ToLong(g.CurrentPosition) * 10000000L
+            Pozisyon_.Pozisyon_Double = ClsFix.ToLong(Ses.CurrentPosition) * 10000000L
             Pozisyon_.Pozisyon_String = ""
-            Pozisyon_.Uzunluk = Math.Floor(g.Duration)
+            Pozisyon_.Uzunluk = Math.Floor(Ses.Duration)
             Pozisyon_.AktifDosya = AktifDosya
             RaiseEvent Posizyon(Pozisyon_)
             JalreRix.KalanZaman.Text = ""

@@ -49,12 +49,12 @@ Public Class IsTestleri
         Pompala(1100)
         Assert.True(Ana.TmrTenSecondSleep.Enabled)
         MdlAutoPlayList_.TenSecondSleep()
-        Assert.Equal(0.2, mdlGlobal.Muzik.g.Duration, 2)
+        Assert.Equal(0.2, mdlGlobal.Muzik.Ses.Duration, 2)
         Pompala(400)
-        Assert.Equal(0.4, mdlGlobal.Muzik.g.Duration, 2)
+        Assert.Equal(0.4, mdlGlobal.Muzik.Ses.Duration, 2)
         Pompala(600)
-        Assert.Equal(3.0, mdlGlobal.Muzik.g.Duration, 2)
-        Assert.Equal(-3750, mdlGlobal.Muzik.g.Volume)
+        Assert.Equal(3.0, mdlGlobal.Muzik.Ses.Duration, 2)
+        Assert.Equal(-3750, mdlGlobal.Muzik.Ses.Volume)
         Assert.Null(Hata)
     End Sub
 
@@ -78,9 +78,9 @@ Public Class IsTestleri
         Baslat("[Genel_Ayarlar]" & vbLf)
         Wav(Path.Combine(Klasor, "Müzikler", "Saygı Duruşu", "Saygı Duruşu.mp3"), 5)
         Ana.BtnSaygiDurusu.PerformClick()
-        Assert.True(mdlGlobal.Muzik.g.Playing)
+        Assert.True(mdlGlobal.Muzik.Ses.Playing)
         Ana.BtnSaygiDurusu.PerformClick()
-        Assert.False(mdlGlobal.Muzik.g.Playing)
+        Assert.False(mdlGlobal.Muzik.Ses.Playing)
         Assert.False(mdlGlobal.MuzikCaliyorMu)
     End Sub
 
@@ -91,7 +91,7 @@ Public Class IsTestleri
         Ana.BtnManuelZilCal.PerformClick()
         Assert.True(mdlGlobal.MuzikCaliyorMu)
         Ana.BtnManuelZilCal.PerformClick()
-        Assert.False(mdlGlobal.Muzik.g.Playing)
+        Assert.False(mdlGlobal.Muzik.Ses.Playing)
     End Sub
 
     <Fact>
@@ -133,12 +133,12 @@ Public Class IsTestleri
         Wav(Path.Combine(Klasor, "Müzikler", "Marşlar", "İstiklal Marşı.mp3"), 5)
         Ana.BtnIstiklalMarsi.PerformClick()
         mdlGlobal.AnaSesTrackBar.Value = 60
-        Assert.Equal(-2000, mdlGlobal.Muzik.g.Volume)
+        Assert.Equal(-2000, mdlGlobal.Muzik.Ses.Volume)
         mdlGlobal.AnaTrackBar.Maximum = 6
         Dim basili = GetType(TrackBar).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         basili.Invoke(mdlGlobal.AnaTrackBar, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
         mdlGlobal.AnaTrackBar.Value = 3
-        Assert.InRange(mdlGlobal.Muzik.g.CurrentPosition, 3.0, 3.5)
+        Assert.InRange(mdlGlobal.Muzik.Ses.CurrentPosition, 3.0, 3.5)
         Pompala(300)
         Assert.StartsWith("00:00:03", mdlGlobal.AnaLabel.Text)
         Assert.Equal("00:00:02", mdlGlobal.KalanZaman.Text)

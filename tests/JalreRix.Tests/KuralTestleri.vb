@@ -92,12 +92,12 @@ Public Class KuralTestleri
         MdlAutoPlayList_.RunPlayList()
         Assert.Equal(MdlAutoPlayList_.CalanMuzik.AnonsuCalacak, CType(MdlAutoPlayList_.CalanMuzikNo, MdlAutoPlayList_.CalanMuzik))
         MdlAutoPlayList_.TenSecondSleep()
-        Assert.Equal(0.2, mdlGlobal.Muzik.g.Duration, 2)
+        Assert.Equal(0.2, mdlGlobal.Muzik.Ses.Duration, 2)
         Pompala(400)
-        Assert.Equal(3.0, mdlGlobal.Muzik.g.Duration, 2)
+        Assert.Equal(3.0, mdlGlobal.Muzik.Ses.Duration, 2)
         Assert.Equal(MdlAutoPlayList_.CalanMuzik.ZilCalacak, CType(MdlAutoPlayList_.CalanMuzikNo, MdlAutoPlayList_.CalanMuzik))
         ' Level 80 is 64 after SesAyarla's square, which Muzik.SesAyarla maps to -(5000 - 64 * 50).
-        Assert.Equal(-1800, mdlGlobal.Muzik.g.Volume)
+        Assert.Equal(-1800, mdlGlobal.Muzik.Ses.Volume)
         Assert.Null(Hata)
     End Sub
 
