@@ -49,9 +49,9 @@ Public Class FrmGenelParcaListesi
             If SelectItem.Length = 15 Then
                 SelectItemIndex = Convert.ToString(LstParcaList.Text.Chars(14))
             ElseIf SelectItem.Length = 16 Then
-                SelectItemIndex = Convert.ToString(LstParcaList.Text.Chars(14) & LstParcaList.Text.Chars(15))
+                SelectItemIndex = LstParcaList.Text.Chars(14) & LstParcaList.Text.Chars(15)
             ElseIf SelectItem.Length = 17 Then
-                SelectItemIndex = Convert.ToString(LstParcaList.Text.Chars(14) & LstParcaList.Text.Chars(15) & LstParcaList.Text.Chars(16))
+                SelectItemIndex = LstParcaList.Text.Chars(14) & LstParcaList.Text.Chars(15) & LstParcaList.Text.Chars(16)
             End If
             TxtSecilenList.Text = "ParcaListesi" & SelectItemIndex
         Catch ex As Exception
@@ -74,10 +74,10 @@ Public Class FrmGenelParcaListesi
     Private Sub BtnDuzenle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDuzenle.Click
         SecilenListe = TxtSecilenList.Text
         If SecilenListe <> "" Then
-            Dim DuzenleFrm As Form
+            Dim DuzenleFrm As FrmGenelParcaListesiDuzenle
             DuzenleFrm = New FrmGenelParcaListesiDuzenle
             DuzenleFrm.Text = "Aktif Liste:" & SecilenListe
-            CType(DuzenleFrm, FrmGenelParcaListesiDuzenle).DuzenlenecekParcaListesi = SecilenListe
+            DuzenleFrm.DuzenlenecekParcaListesi = SecilenListe
             DuzenleFrm.ShowDialog()
             DuzenleFrm.Dispose()
             SecilenListe = ""

@@ -51,7 +51,7 @@ Public Class Muzik
         Dim volumeValue As Integer = 0
         ' The same level goes into the low (left) and high (right) words; 0 mutes the wave output
         ' device.
-        Dim newVolume As UInteger = CType(CType(volumeValue And &HFFFFI, UInteger) Or (CType(volumeValue, UInteger) << 16), UInteger)
+        Dim newVolume As UInteger = CType(volumeValue And &HFFFFI, UInteger) Or (CType(volumeValue, UInteger) << 16)
         waveOutSetVolume(IntPtr.Zero, newVolume)
         MuzikCaliyorMu = False
         JalreRix.HizliButonlariResetle()
@@ -89,7 +89,7 @@ Public Class Muzik
         Timer.Enabled = True
         ' 65530 per channel packs to &HFFFAFFFA, close to full volume.
         Dim volumeValue As Integer = 65530
-        Dim newVolume As UInteger = CType(CType(volumeValue And &HFFFFI, UInteger) Or (CType(volumeValue, UInteger) << 16), UInteger)
+        Dim newVolume As UInteger = CType(volumeValue And &HFFFFI, UInteger) Or (CType(volumeValue, UInteger) << 16)
         waveOutSetVolume(IntPtr.Zero, newVolume)
     End Sub
 
