@@ -32,9 +32,7 @@ Partial Public Class FrmAnonsYayinlari
                 TxtZil.Text = ZilAdi
                 ' This call replaces a file with the same name in Anonslar. A failed copy, such as
                 ' a missing Anonslar folder, throws a subtype of IOException, which is swallowed.
-                If Not String.Equals(Path.GetFullPath(OflZil.FileName), Path.GetFullPath(Application.StartupPath & "\Müzikler\Anonslar\" & ZilAdi), StringComparison.OrdinalIgnoreCase) Then
-                    File.Copy(OflZil.FileName, Application.StartupPath & "\Müzikler\Anonslar\" & ZilAdi, True)
-                End If
+                SesKopyala(OflZil.FileName, Application.StartupPath & "\Müzikler\Anonslar\" & ZilAdi)
                 Kopyalandi = True
             Catch ex As IOException
             Finally

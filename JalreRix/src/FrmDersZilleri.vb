@@ -37,9 +37,7 @@ Partial Public Class FrmDersZilleri
                 ' The copy keeps the picked name, so a same-named file already in the music folder
                 ' is replaced by the newly picked one. A file picked from the music folder itself
                 ' is already in place and is not copied onto itself.
-                If Not String.Equals(Path.GetFullPath(OflZil.FileName), Path.GetFullPath(Application.StartupPath + "\Müzikler\Müzikler\" + ZilAdi), StringComparison.OrdinalIgnoreCase) Then
-                    File.Copy(OflZil.FileName, Application.StartupPath + "\Müzikler\Müzikler\" + ZilAdi, True)
-                End If
+                SesKopyala(OflZil.FileName, Application.StartupPath + "\Müzikler\Müzikler\" + ZilAdi)
                 Kopyalandi = True
             Catch ex As IOException
 

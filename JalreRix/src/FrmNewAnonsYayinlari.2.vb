@@ -43,9 +43,7 @@ Partial Public Class FrmNewAnonsYayinlari
                 ' picked from Anonslar itself is already in place and is not copied onto itself.
                 ' An IOException is caught and dropped. Other exceptions are not caught: the
                 ' Finally block still runs, and then the exception leaves this method.
-                If Not String.Equals(Path.GetFullPath(OflZil.FileName), Path.GetFullPath(Application.StartupPath + "\Müzikler\Anonslar\" + ZilAdi), StringComparison.OrdinalIgnoreCase) Then
-                    File.Copy(OflZil.FileName, (Application.StartupPath + "\Müzikler\Anonslar\" + ZilAdi), True)
-                End If
+                SesKopyala(OflZil.FileName, Application.StartupPath + "\Müzikler\Anonslar\" + ZilAdi)
                 Kopyalandi = True
             Catch ex As IOException
             Finally

@@ -75,6 +75,15 @@ Public Module mdlGlobal
             panel.BeginInvoke(New MethodInvoker(AddressOf eski.Dispose))
         Next
     End Sub
+    ''' <summary>
+    ''' Copies a picked sound to hedef, replacing a file of that name. A file picked from hedef's own
+    ''' place is left as it is: copying a file onto itself can empty it.
+    ''' </summary>
+    Public Sub SesKopyala(ByVal kaynak As String, ByVal hedef As String)
+        If Not String.Equals(IO.Path.GetFullPath(kaynak), IO.Path.GetFullPath(hedef), StringComparison.OrdinalIgnoreCase) Then
+            IO.File.Copy(kaynak, hedef, True)
+        End If
+    End Sub
     Public Sub HataKayit(ByVal Exception As Exception, ByVal HataYeri As String, Optional ByVal Goster As Boolean = True, Optional ByVal Mailat As Boolean = True)
         ' The log is always written; Goster only controls the message box.
         Log.LogYaz(Exception.Message & " Detay: " & Exception.StackTrace, HataYeri)
