@@ -47,8 +47,9 @@ Partial Public Class FrmDersZilleri
                 ' given the file name when the file is in the music folder: after a successful
                 ' copy, or when the picked file is already that folder's file. Exceptions other
                 ' than IOException also reach this block before they propagate, and record nothing.
-                If Kopyalandi Then
-                If OgrenimSekli = "Sabahci" Then
+                If Not Kopyalandi Then
+                    ' The copy failed, so no slot is written.
+                ElseIf OgrenimSekli = "Sabahci" Then
 
                     ' Only "Giris", "Cikis" and "Ogretmen" are handled. Another ZilTipi leaves
                     ' this timetable unchanged.
@@ -363,7 +364,6 @@ Partial Public Class FrmDersZilleri
                                 globalMuzik.Haftasonu_.Ders_15.Ogretmen.Zil = ZilAdi
                         End Select
                     End If
-                End If
                 End If
 
             End Try
