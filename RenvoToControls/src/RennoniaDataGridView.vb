@@ -104,7 +104,8 @@ Public Class RennoniaDataGridView : Inherits System.Windows.Forms.DataGridView
 #Region "SecimKutusunaTiklama"
     Protected Overrides Sub OnCellDoubleClick(ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         MyBase.OnCellDoubleClick(e)
-        If SecimKutusu = True Then
+        ' The column is put in at the next binding, so a box switched on after binding waits for it.
+        If SecimKutusu = True AndAlso Me.Columns.Contains("KolonSec") Then
 
             If e.RowIndex < 0 Then Exit Sub
             ' An unset cell (Nothing) is not equal to 1, so the first toggle selects the row.
@@ -283,7 +284,7 @@ Public Class RennoniaDataGridView : Inherits System.Windows.Forms.DataGridView
             End Select
         End If
         'seçim kutusunda boşluğa tıklayınca iş yapması için
-        If SecimKutusu Then
+        If SecimKutusu AndAlso CurrentRow IsNot Nothing AndAlso Columns.Contains("KolonSec") Then
             If keyData = Keys.Space Then
 
                 If CurrentRow.Cells("KolonSec").Value = 1 Then
@@ -321,9 +322,10 @@ Public Class RennoniaDataGridView : Inherits System.Windows.Forms.DataGridView
 #Region "EnteraBasinceSonrakiCell'agit"
 
     ''' <summary>
-    ''' Needs a current cell, since the error handler only covers the lines after it.
+    ''' Does nothing when there is no current cell, as in an empty grid.
     ''' </summary>
     Public Sub MoveToNextCell()
+        If CurrentCell Is Nothing Then Exit Sub
         Dim cellIndex As Integer = CurrentCell.ColumnIndex
         Dim rowIndex As Integer = CurrentCell.RowIndex
         On Error Resume Next

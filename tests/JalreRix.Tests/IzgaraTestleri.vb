@@ -54,6 +54,9 @@ Public Class IzgaraTestleri
             Assert.All(g.Rows.Cast(Of DataGridViewRow), Sub(s) Assert.Equal(Color.Gold, s.DefaultCellStyle.BackColor))
             g.HicbiriniSecme()
             Assert.Empty(g.SeciliSatirlar)
+            ' An empty grid has no current row for Space to toggle.
+            g.DataSource = CType(g.DataSource, DataTable).Clone()
+            Assert.False(g.Tus(Keys.Space))
         End Using
     End Sub
 
@@ -70,6 +73,14 @@ Public Class IzgaraTestleri
             Assert.Equal(New Point(1, 1), g.CurrentCellAddress)
             Assert.True(g.Tus(Keys.Return))
             Assert.Equal(New Point(0, 2), g.CurrentCellAddress)
+            ' Check boxes switched on after binding wait for the next binding's column.
+            g.SecimKutusu = True
+            g.CiftTikla(0)
+            Assert.False(g.Tus(Keys.Space))
+            Assert.False(g.Columns.Contains("KolonSec"))
+            ' In an empty grid Enter has no cell to move from.
+            g.DataSource = CType(g.DataSource, DataTable).Clone()
+            Assert.True(g.Tus(Keys.Return))
         End Using
     End Sub
 End Class
