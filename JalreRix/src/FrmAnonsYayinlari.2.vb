@@ -31,10 +31,14 @@ Partial Public Class FrmAnonsYayinlari
                 ' the copy fails.
                 TxtZil.Text = ZilAdi
                 ' This call replaces a file with the same name in Anonslar. A failed copy, such as
-                ' a missing Anonslar folder, throws a subtype of IOException, which is swallowed.
+                ' a missing Anonslar folder, throws a subtype of IOException, which is caught below.
                 SesKopyala(OflZil.FileName, Application.StartupPath & "\Müzikler\Anonslar\" & ZilAdi)
                 Kopyalandi = True
             Catch ex As IOException
+                ' The user is told, and ZilAdi is "Boş" as on cancel, so Tümüne Uygula spreads
+                ' nothing either.
+                ZilAdi = "Boş"
+                MsgBox(ex.Message)
             Finally
                 ' This runs in Finally, but the name is recorded only when the file is in
                 ' Anonslar. Exceptions that are not IOException record nothing and propagate to

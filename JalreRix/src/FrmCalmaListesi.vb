@@ -55,6 +55,8 @@ Public Class FrmCalmaListesi
                 Aktif_Liste = Convert.ToString(lstListe.Text.Chars(8) & lstListe.Text.Chars(9))
             ElseIf TireYeri = 12 Then
                 Aktif_Liste = Convert.ToString(lstListe.Text.Chars(8) & lstListe.Text.Chars(9) & lstListe.Text.Chars(10))
+            ElseIf TireYeri = 13 Then
+                Aktif_Liste = Convert.ToString(lstListe.Text.Chars(8) & lstListe.Text.Chars(9) & lstListe.Text.Chars(10) & lstListe.Text.Chars(11))
             End If
         Catch ex As Exception
 

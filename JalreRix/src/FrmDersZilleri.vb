@@ -40,7 +40,10 @@ Partial Public Class FrmDersZilleri
                 SesKopyala(OflZil.FileName, Application.StartupPath + "\Müzikler\Müzikler\" + ZilAdi)
                 Kopyalandi = True
             Catch ex As IOException
-
+                ' The user is told, and ZilAdi is "Boş" as on cancel, so Tümüne Uygula spreads
+                ' nothing either.
+                ZilAdi = "Boş"
+                MsgBox(ex.Message)
             Finally
 
                 ' This block runs whether or not the copy succeeded, but the schedule is only

@@ -6,9 +6,9 @@ Public Class FrmGenelParcaListesi
 
     Private Sub ParcaListeleriGetir()
         LstParcaList.Items.Clear()
-        ' Sections 0 to 100 are read, which is 101 in all. Entries with an empty name or with Sil
-        ' set are hidden.
-        For cikis As Integer = 0 To 100
+        ' Sections 0 to 100 are read, or up to Son_Parca once the growing counter has passed 100.
+        ' Entries with an empty name or with Sil set are hidden.
+        For cikis As Integer = 0 To Math.Max(100, CInt(iniOkuMuzik("Genel_Ayarlar", "Son_Parca", MedkaFixed.Fixed.IniValueType.Integer)))
             ParcListAdi = iniOkuMuzik("ParcaListesi" & cikis, "ParcaListesiAdi", MedkaFixed.Fixed.IniValueType.String)
             Sil = iniOkuMuzik("ParcaListesi" & cikis, "Sil", MedkaFixed.Fixed.IniValueType.Boolean)
             If ParcListAdi <> "" And Sil = False Then

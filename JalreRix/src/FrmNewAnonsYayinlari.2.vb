@@ -41,11 +41,15 @@ Partial Public Class FrmNewAnonsYayinlari
                 TxtZil.Text = ZilAdi
                 ' A same-named file already in Anonslar is replaced by the newly picked one. A file
                 ' picked from Anonslar itself is already in place and is not copied onto itself.
-                ' An IOException is caught and dropped. Other exceptions are not caught: the
+                ' An IOException is caught and shown. Other exceptions are not caught: the
                 ' Finally block still runs, and then the exception leaves this method.
                 SesKopyala(OflZil.FileName, Application.StartupPath + "\Müzikler\Anonslar\" + ZilAdi)
                 Kopyalandi = True
             Catch ex As IOException
+                ' The user is told, and ZilAdi is "Boş" as on cancel, so Tümüne Uygula spreads
+                ' nothing either.
+                ZilAdi = "Boş"
+                MsgBox(ex.Message)
             Finally
 
                 ' Finally runs on every path out of the Try, so the slot below is written from

@@ -16,10 +16,16 @@ Public Class ProgramTestleri
 
     <Fact>
     Public Sub ProgramListesi_SilerAmaAktifProgramiKorur()
-        Baslat(BugunkuProgram("[Program_1]", "Sil=0", "ListeAdi=Program 1", "Etiket=Akşam"))
+        Baslat(BugunkuProgram("[Program_1]", "Sil=0", "ListeAdi=Program 1", "Etiket=Akşam", "[Program_100]", "Sil=0", "ListeAdi=Program 100", "Etiket=Yüz"))
         Ana.BtnAyarlar.PerformClick()
         Dim liste = Ekran(Of FrmCalmaListesi)()
-        Assert.Equal({"Program 0  -  Sabah", "Program 1  -  Akşam"}, liste.lstListe.Items.Cast(Of String))
+        Assert.Equal({"Program 0  -  Sabah", "Program 1  -  Akşam", "Program 100  -  Yüz"}, liste.lstListe.Items.Cast(Of String))
+        ' A three-digit program is the one deleted, not the one selected before it.
+        liste.lstListe.SelectedIndex = 1
+        liste.lstListe.SelectedIndex = 2
+        Diyalog(Sub() liste.BtnProgramSil.PerformClick(), "Yes")
+        Assert.DoesNotContain("[Program_100]", File.ReadAllText(MuzikIni))
+        Assert.Contains("[Program_1]", File.ReadAllText(MuzikIni))
         liste.lstListe.SelectedIndex = 1
         Assert.Contains("Programı Silmek İstiyormusunuz", Diyalog(Sub() liste.BtnProgramSil.PerformClick(), "Yes"))
         Assert.DoesNotContain("[Program_1]", File.ReadAllText(MuzikIni))
@@ -103,15 +109,16 @@ Public Class ProgramTestleri
 
     <Fact>
     Public Sub ParcaListeleri_EklenirSilinirSecilirParcaCikarilir()
-        Baslat("[Genel_Ayarlar]" & vbLf & "Son_Parca=1" & vbLf & "[ParcaListesi1]" & vbLf & "Sil=0" & vbLf & "ParcaListesiAdi=Parça Listesi 1" & vbLf &
+        Baslat("[Genel_Ayarlar]" & vbLf & "Son_Parca=100" & vbLf & "[ParcaListesi1]" & vbLf & "Sil=0" & vbLf & "ParcaListesiAdi=Parça Listesi 1" & vbLf &
                "ParcaSayisi=2" & vbLf & "Muzik0=a.wav" & vbLf & "Muzik1=b.wav" & vbLf)
         Dim listeler As New FrmGenelParcaListesi
         listeler.Show()
+        ' Numbers are not reused, so after many deleted lists the next one is numbered past 100.
         listeler.BtnEkle.PerformClick()
-        Assert.Equal({"Parça Listesi 1", "Parça Listesi 2"}, listeler.LstParcaList.Items.Cast(Of String))
+        Assert.Equal({"Parça Listesi 1", "Parça Listesi 101"}, listeler.LstParcaList.Items.Cast(Of String))
         listeler.LstParcaList.SelectedIndex = 1
         Diyalog(Sub() listeler.BtnSil.PerformClick(), "Yes")
-        Assert.DoesNotContain("[ParcaListesi2]", File.ReadAllText(MuzikIni))
+        Assert.DoesNotContain("[ParcaListesi101]", File.ReadAllText(MuzikIni))
         listeler.LstParcaList.SelectedIndex = 0
         listeler.BtnKaydet.PerformClick()
         Assert.Equal("ParcaListesi1", listeler.SecilenListe)
@@ -210,6 +217,10 @@ Public Class ProgramTestleri
         DosyaSec(Sub() Ekran(Of FrmAnonsYayinlari)().Button1.PerformClick(), Path.Combine(kaynak, "duyuru.wav"))
         Assert.Equal("duyuru.wav", Deger("Program_0", "Sabahci_Ders_1_Ogrenci_Zili_Giris_Anons"))
         Assert.True(File.Exists(Path.Combine(Klasor, "Müzikler", "Anonslar", "duyuru.wav")))
+        ' With the Anonslar folder gone the copy fails: the user is told, and no lesson gets the name.
+        Directory.Delete(Path.Combine(Klasor, "Müzikler", "Anonslar"), True)
+        Assert.Contains("Anonslar", DosyaSec(Sub() Ekran(Of FrmAnonsYayinlari)().Button1.PerformClick(), Path.Combine(kaynak, "giris.wav")))
+        Assert.Equal("duyuru.wav", Deger("Program_0", "Sabahci_Ders_1_Ogrenci_Zili_Giris_Anons"))
         Directory.Delete(kaynak, True)
     End Sub
 
@@ -262,12 +273,31 @@ Public Class ProgramTestleri
         Return Ekran(Of FrmProgramAyarlari)()
     End Function
 
-    ''' <summary>Runs the action; the file dialog it opens is given the path and confirmed.</summary>
-    Private Sub DosyaSec(ByVal islem As Action, ByVal yol As String)
-        Modal(Of Form)(islem, Sub(f)
-                                  Dim kutular = Alt(f)
-                                  kutular.OfType(Of ComboBox)().First(Function(k) k.DropDownStyle = ComboBoxStyle.DropDown).Text = yol
-                                  kutular.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                              End Sub)
-    End Sub
+    ''' <summary>
+    ''' Runs the action; the file dialog it opens is given the path and confirmed. A message window
+    ''' that follows is closed, and its text returned.
+    ''' </summary>
+    Private Function DosyaSec(ByVal islem As Action, ByVal yol As String) As String
+        Dim mesaj As String = Nothing
+        Dim secici As Form = Nothing
+        Dim zaman As New Timer With {.Interval = 50}
+        AddHandler zaman.Tick, Sub()
+                                   Dim f = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso x IsNot secici)
+                                   If f Is Nothing Then Return
+                                   Dim kutular = Alt(f)
+                                   Dim yolKutusu = kutular.OfType(Of ComboBox)().FirstOrDefault(Function(k) k.DropDownStyle = ComboBoxStyle.DropDown)
+                                   If yolKutusu Is Nothing Then
+                                       mesaj = String.Join("|", Metinler(f).Concat(kutular.SelectMany(AddressOf Metinler)))
+                                       f.Close()
+                                   Else
+                                       secici = f
+                                       yolKutusu.Text = yol
+                                       kutular.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                   End If
+                               End Sub
+        zaman.Start()
+        islem()
+        zaman.Stop()
+        Return mesaj
+    End Function
 End Class

@@ -101,7 +101,7 @@ Public Module Yardimci
     End Function
 
     ''' <summary>A control's text, and the private strings a message box draws its message from.</summary>
-    Private Function Metinler(ByVal c As Control) As IEnumerable(Of String)
+    Public Function Metinler(ByVal c As Control) As IEnumerable(Of String)
         Dim l As New List(Of String) From {c.Text}
         For Each a In c.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If a.FieldType Is GetType(String) Then l.Add(CStr(a.GetValue(c)))
