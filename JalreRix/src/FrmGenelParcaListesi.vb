@@ -15,6 +15,8 @@ Public Class FrmGenelParcaListesi
                 LstParcaList.Items.Add(ParcListAdi)
             End If
         Next
+        ' The refilled list has no selection, so the box no longer names one either.
+        TxtSecilenList.Text = ""
         SecilenListe = ""
     End Sub
 

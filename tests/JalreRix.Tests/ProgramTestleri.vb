@@ -114,7 +114,10 @@ Public Class ProgramTestleri
         Dim listeler As New FrmGenelParcaListesi
         listeler.Show()
         ' Numbers are not reused, so after many deleted lists the next one is numbered past 100.
+        ' Adding clears the selection made before it.
+        listeler.LstParcaList.SelectedIndex = 0
         listeler.BtnEkle.PerformClick()
+        Assert.Contains("Silmek İstediğiniz Parçayı Seçiniz", Diyalog(Sub() listeler.BtnSil.PerformClick()))
         Assert.Equal({"Parça Listesi 1", "Parça Listesi 101"}, listeler.LstParcaList.Items.Cast(Of String))
         listeler.LstParcaList.SelectedIndex = 1
         Diyalog(Sub() listeler.BtnSil.PerformClick(), "Yes")
