@@ -7,8 +7,8 @@ Public Class FrmCalmaListesi
     Public ParcaListesi As String
     Public Aktif_Liste As Integer
     ''' <summary>
-    ''' Rebuilds the list from Program_0 to Program_100, showing only entries with Sil 0 and a
-    ''' non-blank name, as "name  -  label".
+    ''' Rebuilds the list from Program_0 to Program_100, or up to Son_Liste once it has passed 100,
+    ''' showing only entries with Sil 0 and a non-blank name, as "name  -  label".
     ''' </summary>
     Public Sub ListeKontrol(ByVal lstCagiran As ListBox)
         lstCagiran.Items.Clear()
@@ -16,7 +16,7 @@ Public Class FrmCalmaListesi
         Dim ListAdi, Etiket As String
         Dim Sil As Integer
 
-        For i As Integer = 0 To 100
+        For i As Integer = 0 To Math.Max(100, CInt(iniOkuMuzik("Genel_Ayarlar", "Son_Liste", MedkaFixed.Fixed.IniValueType.icInt)))
             ListAdi = iniOkuMuzik("Program_" & i, "ListeAdi")
             Etiket = iniOkuMuzik("Program_" & i, "Etiket")
             Sil = iniOkuMuzik("Program_" & i, "Sil", MedkaFixed.Fixed.IniValueType.icInt)
@@ -80,7 +80,7 @@ Public Class FrmCalmaListesi
 
         If RetValue2 Then
             ' A new number is Son_Liste plus one, e.g. Son_Liste 7 gives Program_8 and stores 8
-            ' back. ListeKontrol shows sections only up to Program_100.
+            ' back. ListeKontrol and the day's program scan read up to Son_Liste.
             Dim SLSave As Integer = iniOkuMuzik("Genel_Ayarlar", "Son_Liste", MedkaFixed.Fixed.IniValueType.icInt) + 1
             TempGlobalMuzik = New ClsCalmaListesi("Program_" & SLSave)
             Aktif_Liste = SLSave

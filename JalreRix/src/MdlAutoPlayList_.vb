@@ -42,9 +42,10 @@ Module MdlAutoPlayList_
     End Sub
 
     ''' <summary>
-    ''' Scans Program_0 to Program_99 and picks the program for today. Sections with Sil = "1" or
-    ''' with no CalmaTipi are skipped. The scan never stops early, so when several programs match,
-    ''' the highest-numbered one wins, whatever its type.
+    ''' Scans Program_0 to Program_99, or up to Son_Liste once it has passed 99, and picks the
+    ''' program for today. Sections with Sil = "1" or with no CalmaTipi are skipped. The scan never
+    ''' stops early, so when several programs match, the highest-numbered one wins, whatever its
+    ''' type.
     ''' </summary>
     Public Sub ListControl()
         Dim ProgramNo As String = 0
@@ -58,7 +59,8 @@ Module MdlAutoPlayList_
         Dim RanOut As Boolean = False
         Dim WillActive As String = ""
         Dim Index As Integer = 0
-        Do While Index <= 99
+        Dim SonListe As Integer = iniOkuMuzik("Genel_Ayarlar", "Son_Liste", MedkaFixed.Fixed.IniValueType.icInt)
+        Do While Index <= Math.Max(99, SonListe)
             CalmaTipi = iniOkuMuzik("Program_" & Index, "CalmaTipi", MedkaFixed.Fixed.IniValueType.String)
             ProgramNo = iniOkuMuzik("Program_" & Index, "Sil", MedkaFixed.Fixed.IniValueType.String)
             If ProgramNo <> "1" Then

@@ -46,7 +46,8 @@ Public Class ProgramTestleri
 
     <Fact>
     Public Sub YeniProgram_SihirbazSonundaKaydedilirVeAnaEkranaDoner()
-        Baslat(BugunkuProgram())
+        ' Numbers are not reused, so after many deleted programs the next one is numbered past 100.
+        Baslat(BugunkuProgram().Replace("Son_Liste=0", "Son_Liste=100"))
         Dim ayar = YeniProgramAyarlari()
         Dim bugun = Date.Now.ToString("dddd")
         ayar.TxtEtiket.Text = "Öğle"
@@ -54,12 +55,14 @@ Public Class ProgramTestleri
         ayar.CmbGun.SelectedIndex = ayar.CmbGun.Items.IndexOf(bugun)
         ayar.BtnEkleCikar.PerformClick()
         ayar.BtnKaydet.PerformClick()
-        Assert.Equal("Öğle", Deger("Program_1", "Etiket"))
-        Assert.Equal("Gün", Deger("Program_1", "CalmaTipi"))
-        Assert.Equal(bugun, Deger("Program_1", "CalmaZamani"))
-        Assert.Equal("09:00", Deger("Program_1", "Sabahci_Ders_1_Ogrenci_Zili_Giris_Saat"))
+        Assert.Equal("Öğle", Deger("Program_101", "Etiket"))
+        Assert.Equal("Gün", Deger("Program_101", "CalmaTipi"))
+        Assert.Equal(bugun, Deger("Program_101", "CalmaZamani"))
+        Assert.Equal("09:00", Deger("Program_101", "Sabahci_Ders_1_Ogrenci_Zili_Giris_Saat"))
         Assert.Equal("09:00", Ekran(Of FrmAktifListe)().LvwCalmaPlani.Items(0).SubItems(1).Text)
         Assert.Equal("Uzman Zil - Aktif Program: Öğle", Ana.Text)
+        Ana.BtnAyarlar.PerformClick()
+        Assert.Contains("Program 101  -  Öğle", Ekran(Of FrmCalmaListesi)().lstListe.Items.Cast(Of String))
     End Sub
 
     <Fact>
