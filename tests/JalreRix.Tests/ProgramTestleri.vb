@@ -293,7 +293,7 @@ Public Class ProgramTestleri
                                    Dim kutular = Alt(f)
                                    Dim yolKutusu = kutular.OfType(Of ComboBox)().FirstOrDefault(Function(k) k.DropDownStyle = ComboBoxStyle.DropDown)
                                    If yolKutusu Is Nothing Then
-                                       mesaj = String.Join("|", Metinler(f).Concat(kutular.SelectMany(AddressOf Metinler)))
+                                       mesaj = PencereMetni(f)
                                        f.Close()
                                    Else
                                        secici = f

@@ -68,7 +68,7 @@ Public Module Yardimci
         Dim metin As String = Nothing
         Modal(Of Form)(islem, Sub(f)
                                   Dim kontroller = Alt(f)
-                                  metin = String.Join("|", Metinler(f).Concat(kontroller.SelectMany(AddressOf Metinler)))
+                                  metin = PencereMetni(f)
                                   Dim b = kontroller.OfType(Of Button)().FirstOrDefault(Function(x) cevap IsNot Nothing AndAlso x.Text.Replace("&", "") = cevap)
                                   If b IsNot Nothing Then b.PerformClick() Else f.Close()
                               End Sub)
@@ -100,8 +100,13 @@ Public Module Yardimci
         Return l
     End Function
 
+    ''' <summary>A window's texts and those of every control in it, joined by "|".</summary>
+    Public Function PencereMetni(ByVal f As Form) As String
+        Return String.Join("|", Metinler(f).Concat(Alt(f).SelectMany(AddressOf Metinler)))
+    End Function
+
     ''' <summary>A control's text, and the private strings a message box draws its message from.</summary>
-    Public Function Metinler(ByVal c As Control) As IEnumerable(Of String)
+    Private Function Metinler(ByVal c As Control) As IEnumerable(Of String)
         Dim l As New List(Of String) From {c.Text}
         For Each a In c.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If a.FieldType Is GetType(String) Then l.Add(CStr(a.GetValue(c)))
